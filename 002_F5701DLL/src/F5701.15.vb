@@ -75,7 +75,7 @@ Partial Public Class F5701
         Dim reg_data As UInt16 = (CType((((IO_TEST) And &H1) << 15), UInt16) + CType((((SCAN_MODE) And &H1) << 14), UInt16) + CType((((RESET) And &H1) << 13), UInt16) + CType((((RSV_CTRL_CFG_12) And &H1) << 12), UInt16) + CType((((STANDBY) And &H1) << 11), UInt16) + CType((((SA_IDX) And &H7) << 8), UInt16) + CType((((STROBE_PROG) And &H7) << 5), UInt16) + CType((((LO_SEL) And &H1) << 4), UInt16) + CType((((LO_EN) And &H1) << 3), UInt16) + CType((((TRX_SEL) And &H1) << 2), UInt16) + CType((((TRN) And &H1) << 1), UInt16) + CType((((TRX_EN) And &H1) << 0), UInt16) + 0)
         ' The device is written only after all fields are read. A failed lookup above leaves the
         ' register untouched.
-        Me.WriteRegister(addr, reg_data, RF_LOAD.RF_LOAD, &HFF)
+        Me.WriteRegister(addr, reg_data, RF_LOAD.IMMEDIATE_LOAD, &HFF)
 
         Return result
     End Function
@@ -110,7 +110,7 @@ Partial Public Class F5701
         ' REG1 fills the high byte and REG0 the low byte. REG1=&HAB, REG0=&HCD gives &HABCD.
         ' Values above &HFF lose their upper bits.
         Dim reg_data As UInt16 = (CType((((DATA_OTP_REG1) And &HFF) << 8), UInt16) + CType((((DATA_OTP_REG0) And &HFF) << 0), UInt16) + 0)
-        Me.WriteRegister(addr, reg_data, RF_LOAD.RF_LOAD, &HFF)
+        Me.WriteRegister(addr, reg_data, RF_LOAD.IMMEDIATE_LOAD, &HFF)
 
         Return result
     End Function
@@ -160,7 +160,7 @@ Partial Public Class F5701
         ' The fields cover all 16 bits. ENV_EN=1, ENV_GAIN=2, ENV_BUFF2_CTRL=3 gives &H8000 +
         ' &H4000 + &H3 = &HC003. ENV_GAIN=5 is cut to 1 by the &H3 mask.
         Dim reg_data As UInt16 = (CType((((ENV_EN) And &H1) << 15), UInt16) + CType((((ENV_GAIN) And &H3) << 13), UInt16) + CType((((ENV_DET_CTRL) And &H7) << 10), UInt16) + CType((((ENV_CH_CTRL) And &H3) << 8), UInt16) + CType((((ENV_BUFF_CTRL) And &H7) << 5), UInt16) + CType((((ENV_AMP_CTRL) And &H7) << 2), UInt16) + CType((((ENV_BUFF2_CTRL) And &H3) << 0), UInt16) + 0)
-        Me.WriteRegister(addr, reg_data, RF_LOAD.RF_LOAD, &HFF)
+        Me.WriteRegister(addr, reg_data, RF_LOAD.IMMEDIATE_LOAD, &HFF)
 
         Return result
     End Function
@@ -189,7 +189,7 @@ Partial Public Class F5701
         ' LUT_PTR is 7 bits wide, so 128 wraps to 0. LUT_TRN=1 with LUT_PTR=&H12 gives &H800 +
         ' &H120 = &H920.
         Dim reg_data As UInt16 = (CType((((LUT_TRN) And &H1) << 11), UInt16) + CType((((LUT_PTR) And &H7F) << 4), UInt16) + 0)
-        Me.WriteRegister(addr, reg_data, RF_LOAD.RF_LOAD, &HFF)
+        Me.WriteRegister(addr, reg_data, RF_LOAD.IMMEDIATE_LOAD, &HFF)
 
         Return result
     End Function
@@ -238,7 +238,7 @@ Partial Public Class F5701
         ' The fields cover all 16 bits. SCTAT_CTRL=&HF, SCTAT_EN=1, MBIAS_EN=1 gives &HF000 +
         ' &H100 + &H1 = &HF101. SCTAT_TRIM=8 is cut to 0 by the &H7 mask.
         Dim reg_data As UInt16 = (CType((((SCTAT_CTRL) And &HF) << 12), UInt16) + CType((((SCTAT_TRIM) And &H7) << 9), UInt16) + CType((((SCTAT_EN) And &H1) << 8), UInt16) + CType((((PTAT2_SLOPE) And &H7) << 5), UInt16) + CType((((PTADJ) And &H7) << 2), UInt16) + CType((((VBG_SEL) And &H1) << 1), UInt16) + CType((((MBIAS_EN) And &H1) << 0), UInt16) + 0)
-        Me.WriteRegister(addr, reg_data, RF_LOAD.RF_LOAD, &HFF)
+        Me.WriteRegister(addr, reg_data, RF_LOAD.IMMEDIATE_LOAD, &HFF)
 
         Return result
     End Function

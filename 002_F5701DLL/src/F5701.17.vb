@@ -209,7 +209,7 @@ Partial Public Class F5701
             + 0)
         ' The write happens only after every lookup has succeeded, so a failed lookup throws
         ' before anything reaches the device.
-        WriteRegister(_REG_TRX_ENABLE_ADDR, wr_TRX_ENABLE, RF_LOAD.NOW, &HFF)
+        WriteRegister(_REG_TRX_ENABLE_ADDR, wr_TRX_ENABLE, RF_LOAD.IMMEDIATE_LOAD, &HFF)
 
 
         ' The returned values are the raw field contents before masking, so they can differ from
@@ -405,7 +405,7 @@ Partial Public Class F5701
             + out_tmpRXVGA2_WU _
             + out_tmpRXVGA1_WU _
             + 0)
-        WriteRegister(_REG_TRX_WARMUP_ADDR, wr_TRX_WARMUP, RF_LOAD.NOW, &HFF)
+        WriteRegister(_REG_TRX_WARMUP_ADDR, wr_TRX_WARMUP, RF_LOAD.IMMEDIATE_LOAD, &HFF)
 
 
         ' As with the enable register, the list holds unmasked field values.
@@ -502,7 +502,7 @@ Partial Public Class F5701
             out_tmpTXLO_BIAS_4X + _
             0)
 
-        WriteRegister(_REG_TXLO_BIAS_ADDR, wr_TXLO_BIAS, RF_LOAD.NOW, &HFF)
+        WriteRegister(_REG_TXLO_BIAS_ADDR, wr_TXLO_BIAS, RF_LOAD.IMMEDIATE_LOAD, &HFF)
         Return CRV
 
     End Function

@@ -59,7 +59,7 @@ Partial Public Class F5701
             ((CUShort(TXLO_VGA_CTRL_Variable.GetValue(Me)) And 7US) << 3) +
             ((CUShort(TXLO_CT_4X_Variable.GetValue(Me)) And 7US) << 0) + 0)
         ' Every Write_ method makes this same call; only the address and the packed word differ.
-        Me.WriteRegister(tmpVar, txloctValue, RF_LOAD.LOAD, 255)
+        Me.WriteRegister(tmpVar, txloctValue, RF_LOAD.IMMEDIATE_LOAD, 255)
         Return ret
     End Function
 
@@ -91,7 +91,7 @@ Partial Public Class F5701
             ((CUShort(TXLO_MULT_CTUNE_Variable.GetValue(Me)) And 1US) << 4) +
             ((CUShort(TXLO_VGA_CTUNE_Variable.GetValue(Me)) And 1US) << 3) +
             ((CUShort(TXLO_BIAS_INBUFF_Variable.GetValue(Me)) And 7US) << 0) + 0)
-        Me.WriteRegister(tmpVar, txlospareValue, RF_LOAD.LOAD, 255)
+        Me.WriteRegister(tmpVar, txlospareValue, RF_LOAD.IMMEDIATE_LOAD, 255)
         Return ret
     End Function
 
@@ -131,7 +131,7 @@ Partial Public Class F5701
             ((CUShort(TX_DRV_CASC_BIAS_Variable.GetValue(Me)) And 7US) << 7) +
             ((CUShort(TX_DRV_BIAS_Variable.GetValue(Me)) And 15US) << 3) +
             ((CUShort(TX_BIAS_Variable.GetValue(Me)) And 7US) << 0) + 0)
-        Me.WriteRegister(tmpVar, txdrvbiasValue, RF_LOAD.LOAD, 255)
+        Me.WriteRegister(tmpVar, txdrvbiasValue, RF_LOAD.IMMEDIATE_LOAD, 255)
         Return ret
     End Function
 
@@ -167,7 +167,7 @@ Partial Public Class F5701
             ((CUShort(TXVGA2_PT_PT2_Variable.GetValue(Me)) And 1US) << 7) +
             ((CUShort(TXVGA2_BIAS_Variable.GetValue(Me)) And 7US) << 4) +
             ((CUShort(TXVGA1_BIAS_Variable.GetValue(Me)) And 15US) << 0) + 0)
-        Me.WriteRegister(tmpVar, txfesetValue, RF_LOAD.LOAD, 255)
+        Me.WriteRegister(tmpVar, txfesetValue, RF_LOAD.IMMEDIATE_LOAD, 255)
         Return ret
     End Function
 
@@ -194,7 +194,7 @@ Partial Public Class F5701
         Dim txidacValue As UShort = CUShort(((CUShort(RSV_TX_IDAC_Variable.GetValue(Me)) And 7US) << 13) +
             ((CUShort(TX_DACI_VCM_Variable.GetValue(Me)) And 15US) << 9) +
             ((CUShort(TX_DACI_Variable.GetValue(Me)) And 511US) << 0) + 0)
-        Me.WriteRegister(tmpVar, txidacValue, RF_LOAD.LOAD, 255)
+        Me.WriteRegister(tmpVar, txidacValue, RF_LOAD.IMMEDIATE_LOAD, 255)
         Return ret
     End Function
 
@@ -238,7 +238,7 @@ Partial Public Class F5701
             ((CUShort(TX_LODRV_CTUNEI_Variable.GetValue(Me)) And 3US) << 6) +
             ((CUShort(TX_LODRV_QBIAS_Variable.GetValue(Me)) And 7US) << 3) +
             ((CUShort(TX_LODRV_IBIAS_Variable.GetValue(Me)) And 7US) << 0) + 0)
-        Me.WriteRegister(tmpVar, txlodrvbiasValue, RF_LOAD.LOAD, 255)
+        Me.WriteRegister(tmpVar, txlodrvbiasValue, RF_LOAD.IMMEDIATE_LOAD, 255)
         Return ret
     End Function
 

@@ -53,7 +53,7 @@ Partial Public Class F5701 : Implements INotifyPropertyChanged
         ' nothing. Example: OUT_MATCH2=1, MXRI_BIAS=5 and MXRQ_BIAS=2 give 0x4000+0x28+0x2=0x402A.
         Dim VALUE As UShort = CUShort((TX_PA_OUT_MATCH201VALUE And CUShort(3)) << 14) + CUShort((TX_IFPPF_CTUNE01VALUE And CUShort(1)) << 13) + CUShort((TX_MXR_VCASC01VALUE And CUShort(3)) << 11) + CUShort((TX_MXR_PT_PT2_BG01VALUE And CUShort(3)) << 9) + CUShort((TX_MXR_CTUNE01VALUE And CUShort(3)) << 7) + CUShort((TX_MXR_RTUNE01VALUE And CUShort(1)) << 6) + CUShort((TX_MXRI_BIAS01VALUE And CUShort(7)) << 3) + CUShort((TX_MXRQ_BIAS01VALUE And CUShort(7)) << 0) + CUShort(0)
         ' The write comes last, after all fields are read and packed.
-        Me.WriteRegister(AddrField, VALUE, RF_LOAD.LOAD_REG, 255)
+        Me.WriteRegister(AddrField, VALUE, RF_LOAD.IMMEDIATE_LOAD, 255)
         Return listOfStructs
     End Function
 
@@ -92,7 +92,7 @@ Partial Public Class F5701 : Implements INotifyPropertyChanged
         ' BIAS_R 5:4, PA_BIAS 3:0. The reserved bit is taken from its stored field like the others
         ' and is not forced to zero. Example: CASC_BIAS=4 and PA_BIAS=15 give 0x100+0xF=0x10F.
         Dim VALUE As UShort = CUShort((RSV_TX_PA_BIAS01VALUE And CUShort(1)) << 15) + CUShort((TX_PA_RFFB_CTRL01VALUE And CUShort(1)) << 14) + CUShort((TX_PA_BG_PT01VALUE And CUShort(1)) << 13) + CUShort((TX_PA_OUT_MATCH01VALUE And CUShort(3)) << 11) + CUShort((TX_PA_CASC_CAP01VALUE And CUShort(3)) << 9) + CUShort((TX_PA_CASC_BIAS01VALUE And CUShort(7)) << 6) + CUShort((TX_PA_BIAS_R01VALUE And CUShort(3)) << 4) + CUShort((TX_PA_BIAS01VALUE And CUShort(15)) << 0) + CUShort(0)
-        Me.WriteRegister(AddrField, VALUE, RF_LOAD.LOAD_REG, 255)
+        Me.WriteRegister(AddrField, VALUE, RF_LOAD.IMMEDIATE_LOAD, 255)
         Return listOfStructs
     End Function
 
@@ -123,7 +123,7 @@ Partial Public Class F5701 : Implements INotifyPropertyChanged
         ' DACQ=300 (0x12C) and DACQ_VCM=8 give 0x1000+0x12C=0x112C. A DACQ above 511 keeps only
         ' its low 9 bits, so 513 is written as 1.
         Dim VALUE As UShort = CUShort((RSV_TX_QDAC01VALUE And CUShort(1)) << 15) + CUShort((TX_LO_VCM_RANGE01VALUE And CUShort(1)) << 14) + CUShort((TX_DAC_VCM_CMN01VALUE And CUShort(1)) << 13) + CUShort((TX_DACQ_VCM01VALUE And CUShort(15)) << 9) + CUShort((TX_DACQ01VALUE And CUShort(511)) << 0) + CUShort(0)
-        Me.WriteRegister(AddrField, VALUE, RF_LOAD.LOAD_REG, 255)
+        Me.WriteRegister(AddrField, VALUE, RF_LOAD.IMMEDIATE_LOAD, 255)
         Return listOfStructs
     End Function
 
@@ -155,7 +155,7 @@ Partial Public Class F5701 : Implements INotifyPropertyChanged
         ' Layout: RSV 15:9, EN 8, RDAMP 7, PT_PT2_BG 6:5, VCASC 4:3, BIAS 2:0. Example: EN=1 and
         ' BIAS=3 give 0x100+0x3=0x103.
         Dim VALUE As UShort = CUShort((RSV_TX_RFVGA01VALUE And CUShort(127)) << 9) + CUShort((TX_RFVGA_EN01VALUE And CUShort(1)) << 8) + CUShort((TX_RFVGA_RDAMP01VALUE And CUShort(1)) << 7) + CUShort((TX_RFVGA_PT_PT2_BG01VALUE And CUShort(3)) << 5) + CUShort((TX_RFVGA_VCASC01VALUE And CUShort(3)) << 3) + CUShort((TX_RFVGA_BIAS01VALUE And CUShort(7)) << 0) + CUShort(0)
-        Me.WriteRegister(AddrField, VALUE, RF_LOAD.LOAD_REG, 255)
+        Me.WriteRegister(AddrField, VALUE, RF_LOAD.IMMEDIATE_LOAD, 255)
         Return listOfStructs
     End Function
 
@@ -172,7 +172,7 @@ Partial Public Class F5701 : Implements INotifyPropertyChanged
         ' With a 16-bit mask and no shift, the stored value is written unchanged, so the returned
         ' list matches the written word exactly.
         Dim VALUE As UShort = CUShort((RSV_TX_SPARE01VALUE And CUShort(65535)) << 0) + CUShort(0)
-        Me.WriteRegister(AddrField, VALUE, RF_LOAD.LOAD_REG, 255)
+        Me.WriteRegister(AddrField, VALUE, RF_LOAD.IMMEDIATE_LOAD, 255)
         Return listOfStructs
     End Function
 
@@ -205,7 +205,7 @@ Partial Public Class F5701 : Implements INotifyPropertyChanged
         ' Layout: RSV 15, VGA2_SEC 14:12, VGA2_PRI 11:9, VGA1_SEC 8:7, VGA1_PRI 6:3, BIAS 2:0.
         ' Example: VGA2_PRI=2 and VGA1_PRI=9 give 0x400+0x48=0x448.
         Dim VALUE As UShort = CUShort((RSV_TX_VGA01VALUE And CUShort(1)) << 15) + CUShort((TXVGA2_SEC_CTUNE01VALUE And CUShort(7)) << 12) + CUShort((TXVGA2_PRI_CTUNE01VALUE And CUShort(7)) << 9) + CUShort((TXVGA1_SEC_CTUNE01VALUE And CUShort(3)) << 7) + CUShort((TXVGA1_PRI_CTUNE01VALUE And CUShort(15)) << 3) + CUShort((TXVGA_BIAS01VALUE And CUShort(7)) << 0) + CUShort(0)
-        Me.WriteRegister(AddrField, VALUE, RF_LOAD.LOAD_REG, 255)
+        Me.WriteRegister(AddrField, VALUE, RF_LOAD.IMMEDIATE_LOAD, 255)
         Return listOfStructs
     End Function
 End Class

@@ -52,7 +52,7 @@ Public Overloads Function ConvertDeviceNameToString(ByRef device As F5701_DEVICE
         Case F5701_DEVICE.F5701ZL_L8
             Return "F5701ZL_L8"
         Case F5701_DEVICE.F5701ZL_L6
-            Return "F5701ZL_L6L"
+            Return "F5701ZL_L6"
         Case F5701_DEVICE.F5701Y_H8
             Return "F5701Y_H8"
         Case F5701_DEVICE.F5701Y_H6
@@ -62,7 +62,7 @@ Public Overloads Function ConvertDeviceNameToString(ByRef device As F5701_DEVICE
         Case F5701_DEVICE.F5701Y_L8
             Return "F5701Y_L8"
         Case F5701_DEVICE.F5701Y_L6
-            Return "F5701Y_L6L"
+            Return "F5701Y_L6"
         Case Else
             Return "UNKNOWN"
     End Select

@@ -57,7 +57,7 @@ Partial Public Class F5701
         Dim RegisterValue As UInt16 = CType((((Rx_lna2_fb_FieldValue And &H3) << 14) + ((Rx_lna2_gain_FieldValue And &HF) << 10) + ((Rx_lna1_gain_FieldValue And &H3) << 8) + ((Rsv_RX_FE_SET_7_FieldValue And &H1) << 7) + ((Rxvga2_bias_FieldValue And &H7) << 4) + ((Rxvga1_bias_FieldValue And &HF) << 0) + (&H0 << 0)), UInt16)
         ' The list is built before this write. If WriteRegister throws, the caller gets no list,
         ' even though every field was already read.
-        Me.WriteRegister(Register, RegisterValue, RF_LOAD.IMMEDIATE, &HFF)
+        Me.WriteRegister(Register, RegisterValue, RF_LOAD.IMMEDIATE_LOAD, &HFF)
         Return RegFields
     End Function
 
@@ -98,7 +98,7 @@ Partial Public Class F5701
         ' order, so match entries by name, not by position. Example: RX_BIAS 9 keeps only 9 And 7
         ' = 1.
         Dim RegisterValue As UInt16 = CType((((Rx_balun_ctune_FieldValue And &H3) << 14) + ((Rx_lna1_ctune_FieldValue And &H3) << 12) + ((Rx_lna1_rtune_FieldValue And &H3) << 10) + ((Rx_lna1_casc_bias_FieldValue And &H3) << 8) + ((Rx_lna1_bias_FieldValue And &H7) << 5) + ((Rx_lna_pt_pt2_bg_FieldValue And &H3) << 3) + ((Rx_bias_FieldValue And &H7) << 0) + (&H0 << 0)), UInt16)
-        Me.WriteRegister(Register, RegisterValue, RF_LOAD.IMMEDIATE, &HFF)
+        Me.WriteRegister(Register, RegisterValue, RF_LOAD.IMMEDIATE_LOAD, &HFF)
 
         Return RegFields
     End Function
@@ -138,7 +138,7 @@ Partial Public Class F5701
         ' LNA2_BIAS 2-0. RX_SEL is one bit wide, so only the lowest bit of its stored value
         ' counts: a stored 2 writes 0 and a stored 3 writes 1.
         Dim RegisterValue As UInt16 = CType((((Rsv_rx_lna2_bias_FieldValue And &H3F) << 10) + ((Rx_sel_FieldValue And &H1) << 9) + ((Rx_lna2_ctune_FieldValue And &H3) << 7) + ((Rx_lna2_rtune_FieldValue And &H3) << 5) + ((Rx_lna2_casc_bias_FieldValue And &H3) << 3) + ((Rx_lna2_bias_FieldValue And &H7) << 0) + (&H0 << 0)), UInt16)
-        Me.WriteRegister(Register, RegisterValue, RF_LOAD.IMMEDIATE, &HFF)
+        Me.WriteRegister(Register, RegisterValue, RF_LOAD.IMMEDIATE_LOAD, &HFF)
 
         Return RegFields
     End Function
@@ -175,7 +175,7 @@ Partial Public Class F5701
         ' IBIAS 2-0. Example: QBIAS 5 and IBIAS 5 with every other field 0 give (5 << 3) + 5 =
         ' &H28 + 5 = &H2D.
         Dim RegisterValue As UInt16 = CType((((Rsv_rx_lodrv_bias_FieldValue And &H3) << 14) + ((Rx_lodrv_vcasc_FieldValue And &H3) << 12) + ((Rx_lodrv_qctune_FieldValue And &H3) << 10) + ((Rx_lodrv_ictune_FieldValue And &H3) << 8) + ((Rx_lodrv_pt_pt2_bg_FieldValue And &H3) << 6) + ((Rx_lodrv_qbias_FieldValue And &H7) << 3) + ((Rx_lodrv_ibias_FieldValue And &H7) << 0) + (&H0 << 0)), UInt16)
-        Me.WriteRegister(Register, RegisterValue, RF_LOAD.IMMEDIATE, &HFF)
+        Me.WriteRegister(Register, RegisterValue, RF_LOAD.IMMEDIATE_LOAD, &HFF)
 
         Return RegFields
     End Function
@@ -204,7 +204,7 @@ Partial Public Class F5701
         ' (&H12C) with VCM 7 gives (7 << 9) + &H12C = &HE00 + &H12C = &HF2C. A DAC value of 600
         ' keeps only 600 And &H1FF = 88, so bit 9 is dropped instead of spilling into VCM.
         Dim RegisterValue As UInt16 = CType((((Rsv_rx_loppf_dac_FieldValue And &H7) << 13) + ((Rx_loppf_dac_vcm_FieldValue And &HF) << 9) + ((Rx_loppf_dac_FieldValue And &H1FF) << 0) + (&H0 << 0)), UInt16)
-        Me.WriteRegister(Register, RegisterValue, RF_LOAD.IMMEDIATE, &HFF)
+        Me.WriteRegister(Register, RegisterValue, RF_LOAD.IMMEDIATE_LOAD, &HFF)
 
         Return RegFields
     End Function
@@ -238,7 +238,7 @@ Partial Public Class F5701
         ' bits fill the top of the word, so any new field needs bits taken from them, or the
         ' packing stops covering exactly 16 bits.
         Dim RegisterValue As UInt16 = CType((((Rsv_rx_mix_bias_FieldValue And &H3F) << 10) + ((Rx_mix_lobias_FieldValue And &H3) << 8) + ((Rx_mix_feed_FieldValue And &H7) << 5) + ((Rx_mix_pt_pt2_bg_FieldValue And &H3) << 3) + ((Rx_mix_bias_FieldValue And &H7) << 0) + (&H0 << 0)), UInt16)
-        Me.WriteRegister(Register, RegisterValue, RF_LOAD.IMMEDIATE, &HFF)
+        Me.WriteRegister(Register, RegisterValue, RF_LOAD.IMMEDIATE_LOAD, &HFF)
 
         Return RegFields
     End Function
