@@ -56,3 +56,11 @@ Public Class controlSync
     End Function
 
 End Class
+
+''' <summary>
+''' One child control of a controlSync and the F5701 field it drives.
+''' </summary>
+Public Class controlFieldPair
+    Public controlNameString As String
+    Public dutBitFieldName As String
+End Class

@@ -11,15 +11,6 @@ Partial Public Class Form1
 
     'ensure the control values don't get overwritten before the GUI is seen.
 
-#Region "HARDWARE ACCESS INSTANCES"
-    Private Property Dut As F5701_DLL.F5701
-    Private Property TmrDetectNotification As Timer
-    Private Property TmrDutConnection As Timer
-    'closes the USB device, this allows other GUI's to function with the USB interface.
-    Private Property TmrAutoClose As Timer
-    Private Property TmrProgressBarClear As Timer
-    Private Property TmrSliderDelaySend As Timer
-#End Region
 
     ''' <summary>
     ''' When a control value is changed among duplicate controls, copy value to matching controls.
@@ -137,6 +128,80 @@ Partial Public Class Form1
 
     End Sub
 
+
+    ''' <summary>
+    ''' Creates what the rest of Form1 expects to exist: the device object, timers, logs, the control dictionaries
+    ''' and the selection lists, then loads the default gain lookup table.
+    ''' </summary>
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles Me.Load
+        GUI_STARTING_UP = True
+
+        ' Every slider on the form is a calneTia.
+        TRACKBAR_TYPE = GetType(calneTia)
+        ZALNORIA_TRACKBAR_TYPE = GetType(calneTia)
+        NUMERIC_UPDOWN_TYPE = GetType(NumericUpDown)
+        CHECKBOX_TYPE = GetType(CheckBox)
+        INVERTED_CHECKBOX_TYPE = GetType(InvertedCheckbox)
+        CHECKBOX_LABEL_TYPE = GetType(checkBoxWithLabel)
+        COMBOBOX_TYPE = GetType(ComboBox)
+
+        controlDictionaryToField = New Dictionary(Of String, List(Of String))
+        controlDictionaryDuplicates = New Dictionary(Of String, List(Of String))
+        controlDictionarySyncs = New Dictionary(Of String, controlSync)
+        controlDictionarySyncControls = New Dictionary(Of String, List(Of String))
+        controlDictionaryAllOnOffButtons = New Dictionary(Of String, List(Of String))
+        SliderQueue = New Queue(Of Slider_Queue)
+
+        Dut = New F5701_DLL.F5701
+        dutList = New List(Of F5701_DLL.F5701) From {Dut}
+
+        TmrDetectNotification = New Timer With {.Interval = 500}
+        TmrDutConnection = New Timer With {.Interval = USB_HARDWARE_SCAN_INTERVAL_MS}
+        TmrAutoClose = New Timer With {.Interval = 1000}
+        TmrProgressBarClear = New Timer With {.Interval = 2000}
+        TmrSliderDelaySend = New Timer With {.Interval = 250}
+
+        logBitFieldObj = New LogWindow(Me, txtBitFieldLog, chkEnableBitFieldLog)
+        logRegisterObj = New LogWindow(Me, txtRegisterLog, chkEnableRegLog)
+        ' The register read/write tab has no enable box: its log is always on.
+        logDegugRegisterObj = New LogWindow(Me, txtRegisterRdWrLog, New CheckBox With {.Checked = True})
+
+        DefineDutControlToFieldNames()
+        For Each controlName In controlDictionaryToField.Keys
+            Dim ctrl As Control = Controls.Find(controlName, True)(0)
+            If TypeOf ctrl Is calneTia Then
+                AddHandler CType(ctrl, calneTia).ValueChanged, AddressOf Control_ValueChanged
+            ElseIf TypeOf ctrl Is NumericUpDown Then
+                AddHandler CType(ctrl, NumericUpDown).ValueChanged, AddressOf Control_ValueChanged
+            ElseIf TypeOf ctrl Is CheckBox Then
+                AddHandler CType(ctrl, CheckBox).CheckedChanged, AddressOf Control_ValueChanged
+            ElseIf TypeOf ctrl Is checkBoxWithLabel Then
+                AddHandler CType(ctrl, checkBoxWithLabel).CheckedChanged, AddressOf Control_ValueChanged
+            ElseIf TypeOf ctrl Is ComboBox Then
+                AddHandler CType(ctrl, ComboBox).SelectedIndexChanged, AddressOf Control_ValueChanged
+            End If
+        Next
+
+        cbChipAddress.Items.AddRange({"0", "1", "2", "3", "4", "5", "6", "7"})
+        cbChipAddress.SelectedIndex = 0
+        Dim spiClockRatesMHz As String() = {"0.5", "1", "2", "5", "10", "15", "30"}
+        cbChipWriteMHz.Items.AddRange(spiClockRatesMHz)
+        cbChipReadMHz.Items.AddRange(spiClockRatesMHz)
+        cbChipWriteMHz.SelectedIndex = 1
+        cbChipReadMHz.SelectedIndex = 1
+        cbRegisterNames.Items.AddRange(Dut.RegPropertyNames.ToArray)
+        cbRegisterNames.SelectedIndex = 0
+        cbChipDeviceType.Items.AddRange(Dut.SUPPORTED_DEVICES)
+        cbChipDeviceType.SelectedIndex = 0
+
+        Try
+            gainLut = New F57xx_GainLut(defaultGainLutPath, Me)
+        Catch ex As Exception
+            logBitFieldObj.AddLogEntry("Unable to load the default gain lookup table " & defaultGainLutPath & vbCrLf & ex.Message)
+        End Try
+
+        GUI_STARTING_UP = False
+    End Sub
 
     Private Sub Form1_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         ' Readback follows the menu check state at startup.
@@ -274,7 +339,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub TmrSliderDelaySend_Tick(sender As Object, e As EventArgs)
+    Private Sub TmrSliderDelaySend_Tick(sender As Object, e As EventArgs) Handles TmrSliderDelaySend.Tick
         If SliderQueue.Count > 0 Then
             ' The count is read once when the loop starts, so sliders queued during the loop wait
             ' for a later tick.
@@ -296,7 +361,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub TmrProgressBarClear_Tick(sender As Object, e As EventArgs)
+    Private Sub TmrProgressBarClear_Tick(sender As Object, e As EventArgs) Handles TmrProgressBarClear.Tick
         ' Hides the sent label by painting its text in the status strip's background colour.
         ToolStripSentLabel.ForeColor = toolStrLblConnectionStatus.BackColor
         ToolStripSentLabel.Invalidate()
@@ -312,7 +377,23 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub TmrAutoClose_Tick(sender As Object, e As EventArgs)
+    ''' <summary>
+    ''' Advances the status-bar progress one step, never past its maximum, and repaints it.
+    ''' </summary>
+    Private Sub UpdateProgressBar()
+        If ToolStripProgressBar.Value < ToolStripProgressBar.Maximum Then ToolStripProgressBar.Value += 1
+        mainStatusStrip.Refresh()
+    End Sub
+
+    ''' <summary>
+    ''' Repaints the status bar so that a new status text shows at once.
+    ''' </summary>
+    Private Sub UpdateTaskBar()
+        ToolStripSentLabel.Invalidate()
+        mainStatusStrip.Refresh()
+    End Sub
+
+    Private Sub TmrAutoClose_Tick(sender As Object, e As EventArgs) Handles TmrAutoClose.Tick
         TmrAutoClose.Enabled = False
         If Dut.IsOpen Then
             Dut.Close()
@@ -320,7 +401,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub TmrDetectNotification_Tick(sender As Object, e As EventArgs)
+    Private Sub TmrDetectNotification_Tick(sender As Object, e As EventArgs) Handles TmrDetectNotification.Tick
         tmrNotificationCount = tmrNotificationCount + 1
         ' Odd ticks show orange-red and even ticks the default colour; after 500 ticks, 250
         ' blinks, the blinking stops on the default colour.
@@ -338,7 +419,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub TmrDutConnection_Tick(sender As Object, e As EventArgs)
+    Private Sub TmrDutConnection_Tick(sender As Object, e As EventArgs) Handles TmrDutConnection.Tick
         If IsNothing(Dut) Then
             Exit Sub
         End If
@@ -711,7 +792,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Public Sub DutClass_ValueChanged(sender As Object, e As EventArgs)
+    Public Sub DutClass_ValueChanged(sender As Object, e As EventArgs) Handles Dut.PropertyChanged
 
         ' Device change events are ignored while this flag is set.
         If CONTROL_CHANGED_VALUE Then
@@ -760,7 +841,7 @@ Partial Public Class Form1
                     ' Type comparison is exact, so a control of a derived type matches no branch
                     ' and is not updated.
                     If (ctrlType Is TRACKBAR_TYPE) Then
-                        CType(ctrl, gTrackBar).Value = pValue
+                        CType(ctrl, calneTia).Value = pValue
                     ElseIf (ctrlType Is ZALNORIA_TRACKBAR_TYPE) Then
                         CType(ctrl, calneTia).Value = pValue
 
@@ -794,5 +875,178 @@ Partial Public Class Form1
 
     End Sub
 
+    ''' <summary>
+    ''' Joined to every control in controlDictionaryToField: writes the control's value to each F5701 field mapped
+    ''' to it (the property setter writes the register), mirrors it to the control's duplicates and logs the write.
+    ''' Slider changes are held in SliderQueue until TmrSliderDelaySend_Tick replays them with SEND_SLIDER_DATA set.
+    ''' Nothing happens while values are being loaded into the controls.
+    ''' </summary>
+    Private Sub Control_ValueChanged(sender As Object, e As EventArgs)
+        If SETTING_DEFAULT_VALUES Or GUI_STARTING_UP Or IsNothing(Dut) Then Exit Sub
+        Dim ctrl As Control = CType(sender, Control)
+        Dim fieldNames As List(Of String) = Nothing
+        If Not controlDictionaryToField.TryGetValue(ctrl.Name, fieldNames) Then Exit Sub
+
+        If ctrl.GetType Is TRACKBAR_TYPE AndAlso Not SEND_SLIDER_DATA Then
+            SliderQueue.Enqueue(New Slider_Queue With {.sliderControl = sender, .e = e})
+            ' Restarting the timer sends the slider once it has come to rest.
+            TmrSliderDelaySend.Enabled = False
+            TmrSliderDelaySend.Enabled = True
+            Exit Sub
+        End If
+
+        Dim duplicates As List(Of String) = Nothing
+        If controlDictionaryDuplicates.TryGetValue(ctrl.Name, duplicates) Then
+            If TypeOf ctrl Is calneTia Then
+                UpdateDuplicateTrackbars(CType(ctrl, calneTia), duplicates)
+            ElseIf TypeOf ctrl Is NumericUpDown Then
+                UpdateDuplicateNumericUpDowns(CType(ctrl, NumericUpDown), duplicates)
+            ElseIf TypeOf ctrl Is InvertedCheckbox Then
+                UpdateDuplicateCheckboxes(CType(ctrl, InvertedCheckbox), duplicates)
+            ElseIf TypeOf ctrl Is CheckBox Then
+                UpdateDuplicateCheckboxes(CType(ctrl, CheckBox), duplicates)
+            ElseIf TypeOf ctrl Is checkBoxWithLabel Then
+                UpdateDuplicateCheckboxes(CType(ctrl, checkBoxWithLabel), duplicates)
+            ElseIf TypeOf ctrl Is ComboBox Then
+                UpdateDuplicateComboBoxes(CType(ctrl, ComboBox), duplicates)
+            End If
+        End If
+
+        Dim checkBoard As Boolean = False
+        OpenBoard(checkBoard)
+        Try
+            WriteControlValueToFields(ctrl, fieldNames)
+        Catch ex As Exception
+            Dim message As String = If(IsNothing(ex.InnerException), ex.Message, ex.InnerException.Message)
+            logBitFieldObj.AddLogEntry("Exception In writing hardware" & vbCrLf & message)
+            Using New CenteredMessageBox(Me)
+                MessageBox.Show("Exception In writing hardware" & vbCrLf & message)
+            End Using
+            ResetFtdiBoardSyncGui()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The field value a control shows: the slider or up/down value, 1 for a checked box (an InvertedCheckbox
+    ''' through its inverting Checked), or the combo box index.
+    ''' </summary>
+    Private Function GetControlValue(ctrl As Control) As UShort
+        If TypeOf ctrl Is calneTia Then Return CUShort(CType(ctrl, calneTia).Value)
+        If TypeOf ctrl Is NumericUpDown Then Return CUShort(CType(ctrl, NumericUpDown).Value)
+        If TypeOf ctrl Is InvertedCheckbox Then Return If(CType(ctrl, InvertedCheckbox).Checked, 1US, 0US)
+        If TypeOf ctrl Is CheckBox Then Return If(CType(ctrl, CheckBox).Checked, 1US, 0US)
+        If TypeOf ctrl Is checkBoxWithLabel Then Return If(CType(ctrl, checkBoxWithLabel).Checked, 1US, 0US)
+        Return CUShort(CType(ctrl, ComboBox).SelectedIndex)
+    End Function
+
+    ''' <summary>
+    ''' Sets each writable F5701 property named in fieldNames to the control's value and logs it. Read-only fields
+    ''' are only shown, never written.
+    ''' </summary>
+    Private Sub WriteControlValueToFields(ctrl As Control, fieldNames As List(Of String))
+        Dim value As UShort = GetControlValue(ctrl)
+        Dim chipAddress As Integer = Convert.ToInt32(cbChipAddress.Items(cbChipAddress.SelectedIndex))
+        CONTROL_CHANGED_VALUE = True
+        Try
+            For Each fieldName In fieldNames.ToList
+                Dim fieldProperty = Dut.GetType.GetProperty(fieldName, bindingFlag)
+                If IsNothing(fieldProperty) OrElse Not fieldProperty.CanWrite Then Continue For
+                fieldProperty.SetValue(Dut, Convert.ChangeType(value, fieldProperty.PropertyType))
+                logBitFieldObj.AddAddressedLogEntry(LogWindow.ReadWriteEnum.WRITE, chipAddress, fieldName, value)
+            Next
+        Finally
+            CONTROL_CHANGED_VALUE = False
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Shows in every mapped control the value F5701 holds for its field, without writing anything back.
+    ''' </summary>
+    Private Sub SetControlsWithClassValues()
+        If IsNothing(Dut) Then Exit Sub
+        For Each fieldName In MappedFieldNames()
+            DutClass_ValueChanged(Dut, New PropertyChangedEventArgs(fieldName))
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Reads every mapped field from the chip through its property getter, logs it and shows it in its controls.
+    ''' </summary>
+    Private Sub SetControlsWithDeviceValues()
+        If IsNothing(Dut) Then Exit Sub
+        If Not VALID_ADAPTER_CONNECTED Then
+            Using New CenteredMessageBox(Me)
+                MessageBox.Show("No USB Interface adapter is present." + vbCrLf + "Readback will be cancelled", "No USB Interface Adapter", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End Using
+            Exit Sub
+        End If
+        Dim checkBoard As Boolean = False
+        OpenBoard(checkBoard)
+        TmrAutoClose.Enabled = False
+        Dim chipAddress As Integer = Convert.ToInt32(cbChipAddress.Items(cbChipAddress.SelectedIndex))
+        Dim fieldNames As List(Of String) = MappedFieldNames()
+        ToolStripProgressBar.Maximum = fieldNames.Count
+        ToolStripProgressBar.Value = 0
+        Try
+            For Each fieldName In fieldNames
+                Dim fieldProperty = Dut.GetType.GetProperty(fieldName, bindingFlag)
+                If IsNothing(fieldProperty) OrElse Not fieldProperty.CanRead Then Continue For
+                Dim value As UShort = Dut.GetPropertyValue(fieldName)
+                logBitFieldObj.AddAddressedLogEntry(LogWindow.ReadWriteEnum.READ, chipAddress, fieldName, value)
+                DutClass_ValueChanged(Dut, New PropertyChangedEventArgs(fieldName))
+                UpdateProgressBar()
+            Next
+            ToolStripSentLabel.Text = "Device Values Read!"
+            ToolStripSentLabel.ForeColor = Color.Black
+        Catch ex As Exception
+            Dim message As String = If(IsNothing(ex.InnerException), ex.Message, ex.InnerException.Message)
+            logBitFieldObj.AddAddressedLogEntry(chipAddress, logBitFieldObj.RemoveTextUpToColon(message))
+            Using New CenteredMessageBox(Me)
+                MessageBox.Show("Exception in reading hardware" & vbCrLf & message)
+            End Using
+        End Try
+        If TmrProgressBarClear.Enabled Then TmrProgressBarClear.Enabled = False
+        TmrProgressBarClear.Enabled = True
+        TmrAutoClose.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Writes every mapped field to the chip from its control, with progress and log.
+    ''' </summary>
+    Private Sub SetClassValuesWithControlValues()
+        If Not VALID_ADAPTER_CONNECTED Then
+            Using New CenteredMessageBox(Me)
+                MessageBox.Show("No USB Interface adapter is present." & vbCrLf & "Writing will be cancelled", "No USB Interface Adapter", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End Using
+            Exit Sub
+        End If
+        TmrAutoClose.Enabled = False
+        ToolStripProgressBar.Maximum = controlDictionaryToField.Count
+        ToolStripProgressBar.Value = 0
+        Try
+            For Each kvp In controlDictionaryToField.ToList
+                WriteControlValueToFields(Controls.Find(kvp.Key, True)(0), kvp.Value)
+                UpdateProgressBar()
+            Next
+            ToolStripSentLabel.Text = "Device Values Programmed!"
+            ToolStripSentLabel.ForeColor = Color.Black
+        Catch ex As Exception
+            Dim message As String = If(IsNothing(ex.InnerException), ex.Message, ex.InnerException.Message)
+            Using New CenteredMessageBox(Me)
+                MessageBox.Show("Exception in writing hardware" & vbCrLf & message)
+            End Using
+            ResetFtdiBoardSyncGui()
+        End Try
+        If TmrProgressBarClear.Enabled Then TmrProgressBarClear.Enabled = False
+        TmrProgressBarClear.Enabled = True
+        TmrAutoClose.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Each field mapped to a control, once.
+    ''' </summary>
+    Private Function MappedFieldNames() As List(Of String)
+        Return controlDictionaryToField.Values.SelectMany(Function(fields) fields).Distinct(StringComparer.OrdinalIgnoreCase).ToList
+    End Function
 
 End Class

@@ -585,7 +585,7 @@ Partial Public Class Form1
 
                 For Each register As Byte In registerList
                     Dim value As UInt16 = Dut.ReadRegister(register, address, False)
-                    logRegisterObj.AddAddressedLogEntry(LogWindow.ReadWriteEnum.READ, address, String.Format("0x{0:X2}", register), value)
+                    logRegisterObj.AddAddressedLogEntry(LogWindow.ReadWriteEnum.READ, CInt(address), String.Format("0x{0:X2}", register), value)
 
                     Invoke(Sub() UpdateProgressBar())
                 Next

@@ -258,27 +258,27 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub DutClass_registerWritten(sender As F5701_DLL.F5701, registerAddress As UInteger, registerValue As UInteger)
+    Private Sub DutClass_registerWritten(sender As F5701_DLL.F5701, registerAddress As UInteger, registerValue As UInteger) Handles Dut.RegisterWritten
         ' The address is printed with at least two hex digits, for example 10 as "0x0A". CUShort
         ' is range-checked, so a register value above 65535 throws.
-        logRegisterObj.AddAddressedLogEntry(LogWindow.ReadWriteEnum.WRITE, sender.ChipAddress, $"0x{registerAddress:X2}", CUShort(registerValue))
+        logRegisterObj.AddAddressedLogEntry(LogWindow.ReadWriteEnum.WRITE, CInt(sender.ChipAddress), $"0x{registerAddress:X2}", CUShort(registerValue))
         ' DoEvents lets the log repaint during long write sequences. Other UI events can also run
         ' between register accesses.
         Application.DoEvents()
     End Sub
 
-    Private Sub DutClass_registerRead(sender As F5701_DLL.F5701, registerAddress As UInteger, registerValue As UInteger)
-        logRegisterObj.AddAddressedLogEntry(LogWindow.ReadWriteEnum.READ, sender.ChipAddress, $"0x{registerAddress:X2}", CUShort(registerValue))
+    Private Sub DutClass_registerRead(sender As F5701_DLL.F5701, registerAddress As UInteger, registerValue As UInteger) Handles Dut.RegisterRead
+        logRegisterObj.AddAddressedLogEntry(LogWindow.ReadWriteEnum.READ, CInt(sender.ChipAddress), $"0x{registerAddress:X2}", CUShort(registerValue))
         Application.DoEvents()
     End Sub
 
-    Private Sub DutClass_registerWriteError(sender As F5701_DLL.F5701, registerAddress As UInteger)
-        logRegisterObj.AddAddressedLogEntry(LogWindow.ReadWriteEnum.WRITE_ERROR, sender.ChipAddress, $"0x{registerAddress:X2}")
+    Private Sub DutClass_registerWriteError(sender As F5701_DLL.F5701, registerAddress As UInteger) Handles Dut.RegisterWriteError
+        logRegisterObj.AddAddressedLogEntry(LogWindow.ReadWriteEnum.WRITE_ERROR, CInt(sender.ChipAddress), $"0x{registerAddress:X2}")
         Application.DoEvents()
     End Sub
 
-    Private Sub DutClass_registerReadError(sender As F5701_DLL.F5701, registerAddress As UInteger)
-        logRegisterObj.AddAddressedLogEntry(LogWindow.ReadWriteEnum.READ_ERROR, sender.ChipAddress, $"0x{registerAddress:X2}")
+    Private Sub DutClass_registerReadError(sender As F5701_DLL.F5701, registerAddress As UInteger) Handles Dut.RegisterReadError
+        logRegisterObj.AddAddressedLogEntry(LogWindow.ReadWriteEnum.READ_ERROR, CInt(sender.ChipAddress), $"0x{registerAddress:X2}")
         Application.DoEvents()
     End Sub
 
@@ -479,6 +479,17 @@ Partial Public Class Form1
         TmrAutoClose.Enabled = True
     End Sub
 
+    ''' <summary>
+    ''' Dut takes the chosen variant with its defaults, which the device info box and the controls then show.
+    ''' </summary>
+    Private Sub CbChipDeviceType_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbChipDeviceType.SelectedIndexChanged
+        If IsNothing(Dut) Or cbChipDeviceType.SelectedIndex < 0 Then Exit Sub
+        Dim device As String = cbChipDeviceType.Items(cbChipDeviceType.SelectedIndex).ToString
+        Dut.SetDevice(device)
+        rtbDeviceInfo.Text = Dut.GetDeviceInfo(device)
+        SetControlsWithClassValues()
+    End Sub
+
     Private Sub BtnAutoDetectDevice_Click(sender As Object, e As EventArgs) Handles btnAutoDetectDevice.Click
         btnAutoDetectDevice.Enabled = False
         TmrAutoClose.Enabled = False
@@ -577,12 +588,12 @@ Partial Public Class Form1
 
                     If rbGainLutLocal.Checked Then
                         ' Local switching is addressed to the selected chip only.
-                        Dut.WriteLocalFastGainSwitching(gainLutNumber, Rx_Tx, F5701_DLL.F5701.LUT_LATCH_ENABLE.Enable, chipAddress)
+                        Dut.WriteLocalFastGainSwitching(gainLutNumber, Rx_Tx, F5701_DLL.F5701.LUT_LATCH_ENABLE.IMMEDIATE_LOAD, chipAddress)
                         logBitFieldObj.SetFastBeamLocalLogEntry(LogWindow.ReadWriteEnum.WRITE, CInt(chipAddress), gainLutNumber)
                     Else
                         ' Global switching carries no chip address. Subarray and toggle are both
                         ' disabled, with 0 passed for the value in between.
-                        Dut.WriteGlobalFastGainSwitching(gainLutNumber, Rx_Tx, F5701_DLL.F5701.LUT_LATCH_ENABLE.Enable, F5701_DLL.F5701.SUBARRAY_ENABLE.DISABLE, 0, F5701_DLL.F5701.TOGGLE_ENABLE.DISABLE)
+                        Dut.WriteGlobalFastGainSwitching(gainLutNumber, Rx_Tx, F5701_DLL.F5701.LUT_LATCH_ENABLE.IMMEDIATE_LOAD, F5701_DLL.F5701.SUBARRAY_ENABLE.DISABLED, 0, F5701_DLL.F5701.TOGGLE_ENABLE.NO_LUT_INCREMENT)
                         logBitFieldObj.SetFastBeamGlobalLogEntry(LogWindow.ReadWriteEnum.WRITE, gainLutNumber)
                     End If
                     ToolStripProgressBar.Maximum = 100

@@ -58,7 +58,7 @@ Partial Public Class Form1
         ' Implicit conversion of the combo item to Byte; an item outside 0..255 throws.
         Dim addr As Byte = cbChipAddress.Items(cbChipAddress.SelectedIndex)
 
-        If TxRx = LUT_TXRX.RECEIVE Then
+        If TxRx = LUT_TXRX.RX Then
             fe = Dut.ReadLocalLut_RxFeStruct(idx, addr)
             vga = Dut.ReadLocalLut_RxVgaStruct(idx, addr)
         Else
@@ -477,8 +477,8 @@ Partial Public Class Form1
         UpdateControlAndHardware(trkFeRxVga1Bias, defaultReg("pvt_RXVGA1_BIAS"))
         UpdateControlAndHardware(trkRxVga2GainCtrl, defaultReg("pvt_RXVGA2_CTRL"))
         UpdateControlAndHardware(trkRxVga1GainCtrl, defaultReg("pvt_RXVGA1_CTRL"))
-        UpdateControlAndHardware(chkRx3p5dBAtten, defaultReg("pvt_RXVGA_SW_3p5"))
-        UpdateControlAndHardware(chkRx0p25dBAtten, defaultReg("pvt_RXVGA_SW_0p25"))
+        UpdateControlAndHardware(chkRx3p5dBAtten, defaultReg("pvt_RXVGA_SW_3P5"))
+        UpdateControlAndHardware(chkRx0p25dBAtten, defaultReg("pvt_RXVGA_SW_0P25"))
         ' Cleared only after every default has been written.
         GAIN_LUT_COMMAND_EXECUTED = False
     End Sub
@@ -562,9 +562,9 @@ Partial Public Class Form1
     Private Sub BtnSaveProgramSramActivate_Click(sender As Object, e As EventArgs) Handles btnSaveProgramSramActivate.Click
         Dim latchState As LUT_LATCH_ENABLE
         If chkLblLatchState.Checked Then
-            latchState = LUT_LATCH_ENABLE.ENABLE
+            latchState = LUT_LATCH_ENABLE.IMMEDIATE_LOAD
         Else
-            latchState = LUT_LATCH_ENABLE.DISABLE
+            latchState = LUT_LATCH_ENABLE.BUFFER
         End If
 
         UpdateLutEntry(True, False, latchState)
@@ -575,9 +575,9 @@ Partial Public Class Form1
     Private Sub BtnSaveProgramDirect_Click(sender As Object, e As EventArgs) Handles btnSaveProgramDirect.Click
         Dim latchState As LUT_LATCH_ENABLE
         If chkLblLatchState.Checked Then
-            latchState = LUT_LATCH_ENABLE.ENABLE
+            latchState = LUT_LATCH_ENABLE.IMMEDIATE_LOAD
         Else
-            latchState = LUT_LATCH_ENABLE.DISABLE
+            latchState = LUT_LATCH_ENABLE.BUFFER
         End If
         UpdateLutEntry(False, True, latchState)
 
@@ -587,13 +587,116 @@ Partial Public Class Form1
     Private Sub BtnLutEditSave_Click(sender As Object, e As EventArgs) Handles btnLutEditSave.Click
         Dim latchState As LUT_LATCH_ENABLE
         If chkLblLatchState.Checked Then
-            latchState = LUT_LATCH_ENABLE.ENABLE
+            latchState = LUT_LATCH_ENABLE.IMMEDIATE_LOAD
         Else
-            latchState = LUT_LATCH_ENABLE.DISABLE
+            latchState = LUT_LATCH_ENABLE.BUFFER
         End If
         UpdateLutEntry(False, False, latchState)
 
 
+    End Sub
+
+    ''' <summary>
+    ''' Saves the LUT editor's entry, a receive or transmit entry as rbSramEditVgaRx says, into the table in use at
+    ''' the edited index. With saveToSram it is also written to the chip's LUT memory and selected there by a local
+    ''' fast gain switch with the given latch state; with direct it is written to the VGA and front-end SET
+    ''' registers.
+    ''' </summary>
+    Private Sub UpdateLutEntry(saveToSram As Boolean, direct As Boolean, latch As LUT_LATCH_ENABLE)
+        If IsNothing(Dut) Or IsNothing(gainLut) Then Exit Sub
+        Dim index As Byte = CByte(trkSramEditLutIndex.Value)
+        Dim vga As New LutEntryVga With {.IsRx = rbSramEditVgaRx.Checked,
+            .Vga2CtrlValue = nudSramEditVga2Ctrl.Value, .Vga1CtrlValue = nudSramEditVga1Ctrl.Value,
+            .VgaSw3p5Value = If(chkSramEditVgaSw3p5.Checked, 1, 0), .VgaSw0p25Value = If(chkSramEditVgaSw0p25.Checked, 1, 0),
+            .Vga1RtuneValue = nudSramEditVga1Rtune.Value, .Vga1PtPt2Value = If(chkLblSramEditVga1PtPt2.Checked, 1, 0)}
+        Dim fe As New LutEntryFe With {.IsRx = rbSramEditVgaRx.Checked,
+            .Lna2FbValue = nudSramEditFeLna2Fb.Value, .Lna2GainValue = nudSramEditFeLna2Gain.Value, .Lna1GainValue = nudSramEditFeLna1Gain.Value,
+            .Vga2BiasValue = nudSramEditFeVga2Bias.Value, .Vga1BiasValue = nudSramEditFeVga1Bias.Value,
+            .RfVgaGainValue = nudSramEditFeRfVgaGain.Value, .Vga2PtPt2Value = If(chkLblSramEditFeVga2PtPt2.Checked, 1, 0)}
+        gainLut.Update(index, vga)
+        gainLut.Update(index, fe)
+        ToolStripSentLabel.Text = "Gain LUT Entry Saved!"
+
+        If saveToSram Or direct Then
+            Dim checkBoard As Boolean = False
+            OpenBoard(checkBoard)
+            Dim chipAddress As Byte = Convert.ToByte(cbChipAddress.Items(cbChipAddress.SelectedIndex))
+            Try
+                If saveToSram Then
+                    If vga.IsRx Then
+                        Dut.WriteLutRxVGAEntry(index, vga, chipAddress)
+                        Dut.WriteLutRxFeEntry(index, fe, chipAddress)
+                    Else
+                        Dut.WriteLutTxVGAEntry(index, vga, chipAddress)
+                        Dut.WriteLutTxFeEntry(index, fe, chipAddress)
+                    End If
+                    Dut.WriteLocalFastGainSwitching(index, If(vga.IsRx, LUT_TXRX.RX, LUT_TXRX.TX), latch, chipAddress)
+                    logBitFieldObj.SetFastBeamLocalLogEntry(LogWindow.ReadWriteEnum.WRITE, CInt(chipAddress), index)
+                    ToolStripSentLabel.Text = "Gain LUT Entry Programmed And Activated!"
+                End If
+                If direct Then
+                    WriteDirectEntry(vga, fe)
+                    ToolStripSentLabel.Text = "Gain LUT Entry Programmed Direct!"
+                End If
+                GAIN_LUT_COMMAND_EXECUTED = True
+            Catch ex As Exception
+                Using New CenteredMessageBox(Me)
+                    MessageBox.Show("Exception in writing Gain LUT entry to hardware" + vbNewLine + If(IsNothing(ex.InnerException), ex.Message, ex.InnerException.Message))
+                End Using
+            End Try
+        End If
+        ToolStripSentLabel.ForeColor = Color.Black
+        If TmrProgressBarClear.Enabled Then TmrProgressBarClear.Enabled = False
+        TmrProgressBarClear.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Writes the Direct LUT Entry Select controls to the VGA and front-end SET registers, as a receive or transmit
+    ''' entry as the table entry at the selected index is.
+    ''' </summary>
+    Private Sub UpdateDirectEntry()
+        If IsNothing(Dut) Or IsNothing(gainLut) Then Exit Sub
+        Dim isRx As Boolean = gainLut.GetLookupTableFeEntry(CByte(trkRegisterLutIndex.Value)).IsRx
+        Dim vga As New LutEntryVga With {.IsRx = isRx,
+            .Vga2CtrlValue = nudDirectVga2Ctrl.Value, .Vga1CtrlValue = nudDirectVga1Ctrl.Value,
+            .VgaSw3p5Value = If(chkDirectVgaSw3p5.Checked, 1, 0), .VgaSw0p25Value = If(chkDirectVgaSw0p25.Checked, 1, 0),
+            .Vga1RtuneValue = nudDirectVga1Rtune.Value, .Vga1PtPt2Value = If(chkDirectVga1PtPt2.Checked, 1, 0)}
+        Dim fe As New LutEntryFe With {.IsRx = isRx,
+            .Lna2FbValue = nudDirectFeLna2FB.Value, .Lna2GainValue = nudDirectFeLna2Gain.Value, .Lna1GainValue = nudDirectFeLna1Gain.Value,
+            .Vga2BiasValue = nudDirectFeVga2Bias.Value, .Vga1BiasValue = nudDirectFeVga1Bias.Value,
+            .RfVgaGainValue = nudDirectFeRfVgaGain.Value, .Vga2PtPt2Value = If(chkDirectFeVga2PtPt2.Checked, 1, 0)}
+        Dim checkBoard As Boolean = False
+        OpenBoard(checkBoard)
+        Try
+            WriteDirectEntry(vga, fe)
+            GAIN_LUT_COMMAND_EXECUTED = True
+            ToolStripSentLabel.Text = "Direct LUT Entry Programmed!"
+            ToolStripSentLabel.ForeColor = Color.Black
+            If TmrProgressBarClear.Enabled Then TmrProgressBarClear.Enabled = False
+            TmrProgressBarClear.Enabled = True
+        Catch ex As Exception
+            Using New CenteredMessageBox(Me)
+                MessageBox.Show("Exception in writing Gain LUT entry to hardware" + vbNewLine + If(IsNothing(ex.InnerException), ex.Message, ex.InnerException.Message))
+            End Using
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Writes a LUT entry to the receive or transmit VGA and FE SET registers and logs the fields written.
+    ''' </summary>
+    Private Sub WriteDirectEntry(vga As LutEntryVga, fe As LutEntryFe)
+        Dim written As New List(Of KeyValuePair(Of String, UShort))
+        If vga.IsRx Then
+            written.AddRange(Dut.UpdateRxVgaSet(vga))
+            written.AddRange(Dut.UpdateRxFeSet(fe))
+        Else
+            written.AddRange(Dut.UpdateTxVgaSet(vga))
+            written.AddRange(Dut.UpdateTxFeSet(fe))
+        End If
+        Dim chipAddress As Integer = Convert.ToInt32(cbChipAddress.Items(cbChipAddress.SelectedIndex))
+        For Each kvp In written
+            If Not kvp.Key.StartsWith("REGISTER") Then logBitFieldObj.AddAddressedLogEntry(LogWindow.ReadWriteEnum.WRITE, chipAddress, kvp.Key, kvp.Value)
+        Next
     End Sub
 
 End Class

@@ -167,6 +167,14 @@ Partial Public Class Form1
     Dim SliderQueue As Queue(Of Slider_Queue)
 
     ''' <summary>
+    ''' A slider change held back for TmrSliderDelaySend_Tick, which replays it through Control_ValueChanged.
+    ''' </summary>
+    Private Structure Slider_Queue
+        Dim sliderControl As Object
+        Dim e As EventArgs
+    End Structure
+
+    ''' <summary>
     ''' List of chip objects, kept apart from the Dut field. Removing or replacing an entry here
     ''' does not change what Dut refers to and does not detach Dut's handlers.
     ''' </summary>

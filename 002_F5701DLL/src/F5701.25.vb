@@ -508,7 +508,8 @@ Partial Public Class F5701
         pvt_ID_CLASS = (Reg_Value >> 12) And &HF
         pvt_ID_FREQ = (Reg_Value >> 8) And &HF
         pvt_BASE_REV = (Reg_Value >> 4) And &HF
-        pvt_METAL_REV = (Reg_Value >> 0) And &HF
+        pvt_METAL_REV = (Reg_Value >> 2) And &H3
+        pvt_VARIANTS = (Reg_Value >> 0) And &H3
     End Sub
 
     ''' <summary>
