@@ -126,7 +126,7 @@ Public Class DeviceTests
         Dim expected = setting.Split(","c).Select(Function(part) CByte(Integer.Parse(part.Trim) And 7)).Distinct().OrderBy(Function(a) a).ToList()
         Assert.Equal(expected, dut.AutoDetectChipAddress())
         dut.ChipAddress = expected.Last()
-        Assert.Equal(F5701_DLL.F5701.F5701_DEVICE.F5701Y_H8, dut.AutoDetectDevice())
+        Assert.Equal(F5701_DLL.F5701.F5701_DEVICE.F5701ZL_H8, dut.AutoDetectDevice())
     End Sub
 
     <Fact>
