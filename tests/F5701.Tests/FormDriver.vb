@@ -68,7 +68,13 @@ Friend Class FormDriver
 
     Private Sub CloseMessageBox(sender As Object, e As EventArgs)
         For Each openForm As Form In Application.OpenForms.Cast(Of Form).ToList
-            If openForm.GetType.Name <> "MessageBoxForm" Then Continue For
+            If openForm Is Form Then Continue For
+            If openForm.GetType.Name <> "MessageBoxForm" Then
+                ' A dialog of the program (help, drivers): recorded by its title and closed.
+                Messages.Add(openForm.Text)
+                openForm.Close()
+                Continue For
+            End If
             Messages.Add(String.Join(" ", openForm.Controls.Cast(Of Control).Select(Function(c) c.Text)) & " " & MessageText(openForm))
             Dim hasYes = openForm.Controls.OfType(Of Button).Any(Function(b) b.DialogResult = DialogResult.Yes)
             openForm.DialogResult = If(hasYes AndAlso Answers.Count > 0, Answers.Dequeue, If(hasYes, DialogResult.Yes, DialogResult.OK))
