@@ -28,6 +28,23 @@ Partial Public Class Form1
         chkLblSramEditFeVga2PtPt2.Enabled = enabled
         btnLutEditCancel.Enabled = enabled
         UpdateLutEditGainLutTable()
+        RbSramEditVgaRx_CheckedChanged(sender, e)
+    End Sub
+
+    ''' <summary>
+    ''' Receive or transmit entry: while editing, a receive entry takes the LNA boxes and a transmit entry the
+    ''' RTUNE, PT_PT2 and RF VGA boxes, as LutEntryRxFe/RxVga and LutEntryTxFe/TxVga hold them.
+    ''' </summary>
+    Private Sub RbSramEditVgaRx_CheckedChanged(sender As Object, e As EventArgs) Handles rbSramEditVgaRx.CheckedChanged, rbSramEditVgaTx.CheckedChanged
+        Dim isRx As Boolean = rbSramEditVgaRx.Checked
+        Dim enabled As Boolean = chkSramEditEn.Checked
+        nudSramEditFeLna2Fb.Enabled = enabled And isRx
+        nudSramEditFeLna2Gain.Enabled = enabled And isRx
+        nudSramEditFeLna1Gain.Enabled = enabled And isRx
+        nudSramEditVga1Rtune.Enabled = enabled And Not isRx
+        chkLblSramEditVga1PtPt2.Enabled = enabled And Not isRx
+        nudSramEditFeRfVgaGain.Enabled = enabled And Not isRx
+        chkLblSramEditFeVga2PtPt2.Enabled = enabled And Not isRx
     End Sub
 
     Private Sub NudGainLutEditIdx_ValueChanged(sender As Object, e As EventArgs) Handles trkSramEditLutIndex.ValueChanged
@@ -42,6 +59,31 @@ Partial Public Class Form1
         UpdateDirectGainLutTable()
         If chkDirectAutoSend.Checked Then UpdateDirectEntry()
 
+    End Sub
+
+    Private Sub BtnDirectUpdateNow_Click(sender As Object, e As EventArgs) Handles btnDirectUpdateNow.Click
+        UpdateDirectEntry()
+    End Sub
+
+    ''' <summary>
+    ''' Reads the LUT register from the chip and shows LUT_PTR and LUT_TRN in their controls, without writing them
+    ''' back.
+    ''' </summary>
+    Private Sub BtnLutRegisterRead_Click(sender As Object, e As EventArgs) Handles btnLutRegisterRead.Click
+        If IsNothing(Dut) Then Exit Sub
+        Dim checkBoard As Boolean = False
+        OpenBoard(checkBoard)
+        Dim chipAddress As Integer = Convert.ToInt32(cbChipAddress.Items(cbChipAddress.SelectedIndex))
+        Try
+            For Each fieldName In {"LUT_PTR", "LUT_TRN"}
+                logBitFieldObj.AddAddressedLogEntry(LogWindow.ReadWriteEnum.READ, chipAddress, fieldName, Dut.GetPropertyValue(fieldName))
+                DutClass_ValueChanged(Dut, New System.ComponentModel.PropertyChangedEventArgs(fieldName))
+            Next
+        Catch ex As Exception
+            Using New CenteredMessageBox(Me)
+                MessageBox.Show("Exception in reading hardware" & vbCrLf & If(IsNothing(ex.InnerException), ex.Message, ex.InnerException.Message))
+            End Using
+        End Try
     End Sub
 
     ''' <summary>
@@ -112,8 +154,10 @@ Partial Public Class Form1
 
         If fe.IsRx Then
             lblLutEditTxRx.Text = "RECEIVE"
+            rbSramEditVgaRx.Checked = True
         Else
             lblLutEditTxRx.Text = "TRANSMIT"
+            rbSramEditVgaTx.Checked = True
         End If
 
     End Sub
@@ -529,6 +573,16 @@ Partial Public Class Form1
                 Control_ValueChanged(cast_control, e)
             Else
                 cast_control.Checked = Convert.ToBoolean(value)
+            End If
+            Exit Sub
+        End If
+
+        If control_type = COMBOBOX_TYPE Then
+            Dim cast_control As ComboBox = userControl
+            If cast_control.SelectedIndex = value Then
+                Control_ValueChanged(cast_control, e)
+            Else
+                cast_control.SelectedIndex = value
             End If
             Exit Sub
         End If
