@@ -126,8 +126,8 @@ Namespace Global.FT2232H
         Private Const REG_LUT As Integer = 1, REG_CHIP_ID As Integer = 7, REG_ADC_SEL As Integer = 10, REG_ADC_CTRL As Integer = 11
         Private Const REG_PDET_SW_CTRL As Integer = 6, REG_TRX_ENABLE As Integer = 16, REG_TX_VGA_SET As Integer = 34, REG_TX_FE_SET As Integer = 35
         Private Const REG_DATA_ADC_CHN_0 As Integer = 79
-        ' CHIP_ID: ID_CLASS 1 (bits 15..12), ID_FREQ 1 (11..8), BASE_REV 1 (7..4), METAL_REV 1 (3..2), VARIANTS 1 (1..0): F5701ZL_H8.
-        Private Const CHIP_ID As UShort = &H1115US
+        ' CHIP_ID: ID_CLASS 1 (bits 15..14), ID_FREQ 1 (13..12), BASE_REV 1 (11..8), METAL_REV 1 (7..4), VARIANTS 1 (3..0): F5701ZL_H8.
+        Private Const CHIP_ID As UShort = &H5111US
 
         Private Class Chip
             Public Regs(127) As UShort

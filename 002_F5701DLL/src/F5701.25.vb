@@ -501,15 +501,15 @@ Partial Public Class F5701
     End Sub
 
     ''' <summary>
-    ''' Reads the read-only CHIP_ID register into its fields.
+    ''' Reads the read-only CHIP_ID register into its fields (bit positions as the chip ID tooltips give them).
     ''' </summary>
     Public Overridable Sub Read_CHIP_ID()
         Dim Reg_Value As UShort = ReadRegister(REG_CHIP_ID_ADDR) And REG_CHIP_ID_READ_COMP_MASK
-        pvt_ID_CLASS = (Reg_Value >> 12) And &HF
-        pvt_ID_FREQ = (Reg_Value >> 8) And &HF
-        pvt_BASE_REV = (Reg_Value >> 4) And &HF
-        pvt_METAL_REV = (Reg_Value >> 2) And &H3
-        pvt_VARIANTS = (Reg_Value >> 0) And &H3
+        pvt_ID_CLASS = (Reg_Value >> 14) And &H3
+        pvt_ID_FREQ = (Reg_Value >> 12) And &H3
+        pvt_BASE_REV = (Reg_Value >> 8) And &HF
+        pvt_METAL_REV = (Reg_Value >> 4) And &HF
+        pvt_VARIANTS = (Reg_Value >> 0) And &HF
     End Sub
 
     ''' <summary>
