@@ -517,6 +517,18 @@ Partial Public Class Form1
 
     End Sub
 
+    ''' <summary>
+    ''' The chosen adapter board is the one OpenBoard opens next: the open board is closed, and the flag makes the
+    ''' next open set up the new board's ports, SPI and clock rates instead of reopening the old ones.
+    ''' </summary>
+    Private Sub CbAdapterSerialNumbers_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbAdapterSerialNumbers.SelectedIndexChanged
+        If IsNothing(Dut) Then Exit Sub
+        If Dut.IsOpen Then
+            Dut.Close()
+        End If
+        needsSpiConfiguration = True
+    End Sub
+
 
     Private Sub UpdateDuplicateComboBoxes(ByRef senderControl As ComboBox, ByRef controlList As List(Of String), Optional ByRef updateOnlyChildControlValues As Boolean = True)
 

@@ -154,6 +154,8 @@ Partial Public Class Form1
                 adcSlopeTemp = Double.Parse(tbBasicAdcSlopeTemp.Text)
                 adcOffsetTemp = Double.Parse(tbBasicAdcOffsetTemp.Text)
 
+                tempAdcAverage = valueAdcAvg
+                tempAdcMedian = adcMidValue
                 If rbAdvTempAvgAvg.Checked Then
                     tbBasicAdcDigValTemp.Text = valueAdcAvg.ToString
                 Else
@@ -208,6 +210,23 @@ Partial Public Class Form1
         End If
         btnAdcMeasTemp.Enabled = True
         btnAdcMeasTemp.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' The average and the median of the last temperature measurement, kept for the Avg/Median radio buttons.
+    ''' </summary>
+    Private tempAdcAverage As UInt32
+    Private tempAdcMedian As UInt16
+
+    ''' <summary>
+    ''' The digital value box shows the last temperature measurement's average or median, as the radio buttons say.
+    ''' </summary>
+    Private Sub RbAdvTempAvg_CheckedChanged(sender As Object, e As EventArgs) Handles rbAdvTempAvgAvg.CheckedChanged, rbAdvTempAvgMean.CheckedChanged
+        If rbAdvTempAvgAvg.Checked Then
+            tbBasicAdcDigValTemp.Text = tempAdcAverage.ToString
+        Else
+            tbBasicAdcDigValTemp.Text = tempAdcMedian.ToString
+        End If
     End Sub
 
     Private Sub BtnAdcMeasPdet_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnAdcMeasPowerDet.Click

@@ -109,6 +109,79 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
+    ''' Reads the chip ID register of the selected chip and shows it whole and split into its fields.
+    ''' </summary>
+    Private Sub BtnReadChipId_Click(sender As Object, e As EventArgs) Handles btnReadChipId.Click
+        If IsNothing(Dut) Then Exit Sub
+        Try
+            Dim checkBoard As Boolean = False
+            OpenBoard(checkBoard)
+            Dim chipId As UShort = Dut.ReadRegister(Dut.REG_CHIP_ID_ADDR)
+            logBitFieldObj.AddAddressedLogEntry(LogWindow.ReadWriteEnum.READ, Convert.ToInt32(cbChipAddress.Items(cbChipAddress.SelectedIndex)), "CHIP_ID", chipId)
+            txtChipId.Text = String.Format("0x{0:X4}", chipId)
+            txtIdClass.Text = Dut.ID_CLASS.ToString
+            txtIdFreq.Text = Dut.ID_FREQ.ToString
+            txtBaseRev.Text = Dut.BASE_REV.ToString
+            txtMetalRev.Text = Dut.METAL_REV.ToString
+            txtIdVariant.Text = Dut.VARIANTS.ToString
+        Catch ex As Exception
+            Using New CenteredMessageBox(Me)
+                MessageBox.Show("There was an exception reading current values from the chip." & vbCrLf & ex.Message, "Error reading values from device", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End Using
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Each Read button of the SRAM test shows its result read from the selected chip: the CRC, the done flag or the
+    ''' error flag.
+    ''' </summary>
+    Private Sub BtnReadSram_Click(sender As Object, e As EventArgs) Handles btnReadSramCRC.Click, btnReadSramDone.Click, btnReadSramError.Click
+        If IsNothing(Dut) Then Exit Sub
+        Try
+            Dim checkBoard As Boolean = False
+            OpenBoard(checkBoard)
+            Dim fieldName As String = "SRAM_ERR"
+            Dim resultBox As NumericUpDown = nudSramErrors
+            If sender Is btnReadSramCRC Then
+                fieldName = "CRC_RESULT"
+                resultBox = nudSramResult
+            ElseIf sender Is btnReadSramDone Then
+                fieldName = "SRAM_DONE"
+                resultBox = nudSramDone
+            End If
+            Dim value As UShort = Dut.GetPropertyValue(fieldName)
+            logBitFieldObj.AddAddressedLogEntry(LogWindow.ReadWriteEnum.READ, Convert.ToInt32(cbChipAddress.Items(cbChipAddress.SelectedIndex)), fieldName, value)
+            resultBox.Value = value
+        Catch ex As Exception
+            Using New CenteredMessageBox(Me)
+                MessageBox.Show("There was an exception reading current values from the chip." & vbCrLf & ex.Message, "Error reading values from device", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End Using
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Pulses the STROBE line of the adapter board once.
+    ''' </summary>
+    Private Sub BtnToggleStrobe_Click(sender As Object, e As EventArgs) Handles btnToggleStrobe.Click
+        If IsNothing(Dut) Then Exit Sub
+        Dim checkBoard As Boolean = False
+        OpenBoard(checkBoard)
+        If Dut.IsOpen Then
+            Dut.ToggleStrobeLine()
+            logBitFieldObj.AddLogEntry("STROBE line toggled")
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' With TRX_SEL on GPIO the TRX pin switches between transmit and receive, on REG the TRn field does; only the
+    ''' box that switches can be changed.
+    ''' </summary>
+    Private Sub ChkLblCtrlCfgTrxSel2_CheckedChanged(sender As Object, e As EventArgs) Handles chkLblCtrlCfgTrxSel2.CheckedChanged
+        chkTrxPin.Enabled = chkLblCtrlCfgTrxSel2.Checked
+        chkLblCtrlCfgTrn2.Enabled = Not chkLblCtrlCfgTrxSel2.Checked
+    End Sub
+
+    ''' <summary>
     ''' Ties or unties the master control and its children from a sync checkbox.
     ''' CONTROL_CHANGED_VALUE stays True for the whole remap, so handlers that check it, such as
     ''' TrkGainLutIndex_ValueChanged, ignore the value changes made here. It is cleared on both the
@@ -341,6 +414,84 @@ Partial Public Class Form1
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Puts the address of the chosen register in the address box of the register read/write tab.
+    ''' </summary>
+    Private Sub CbRegisterNames_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbRegisterNames.SelectedIndexChanged
+        If IsNothing(Dut) Or cbRegisterNames.SelectedIndex < 0 Then Exit Sub
+        nudRegAddr.Value = Dut.GetPropertyValue(cbRegisterNames.Items(cbRegisterNames.SelectedIndex).ToString)
+    End Sub
+
+    ''' <summary>
+    ''' Reads the register at nudRegAddr from the selected chip into nudRegValue and logs it.
+    ''' </summary>
+    Private Sub BtnReadRegister_Click(sender As Object, e As EventArgs) Handles btnReadRegister.Click
+        If IsNothing(Dut) Then Exit Sub
+        Try
+            Dim checkBoard As Boolean = False
+            OpenBoard(checkBoard)
+            Dim register As Byte = CByte(nudRegAddr.Value)
+            Dim value As UShort = Dut.ReadRegister(register)
+            nudRegValue.Value = value
+            logDegugRegisterObj.AddAddressedLogEntry(LogWindow.ReadWriteEnum.READ, Convert.ToInt32(cbChipAddress.Items(cbChipAddress.SelectedIndex)), String.Format("0x{0:X2}", register), value)
+        Catch ex As Exception
+            Using New CenteredMessageBox(Me)
+                MessageBox.Show("There was an exception reading current values from the chip." & vbCrLf & ex.Message, "Error reading values from device", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End Using
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Writes nudRegValue to the register at nudRegAddr of the selected chip and logs it.
+    ''' </summary>
+    Private Sub BtnWriteRegister_Click(sender As Object, e As EventArgs) Handles btnWriteRegister.Click
+        If IsNothing(Dut) Then Exit Sub
+        Try
+            Dim checkBoard As Boolean = False
+            OpenBoard(checkBoard)
+            Dim register As Byte = CByte(nudRegAddr.Value)
+            Dim value As UShort = CUShort(nudRegValue.Value)
+            Dut.WriteRegister(register, value)
+            logDegugRegisterObj.AddAddressedLogEntry(LogWindow.ReadWriteEnum.WRITE, Convert.ToInt32(cbChipAddress.Items(cbChipAddress.SelectedIndex)), String.Format("0x{0:X2}", register), value)
+        Catch ex As Exception
+            Dim message As String = If(IsNothing(ex.InnerException), ex.Message, ex.InnerException.Message)
+            logDegugRegisterObj.AddLogEntry("Exception In writing hardware" & vbCrLf & message)
+            Using New CenteredMessageBox(Me)
+                MessageBox.Show("Exception In writing hardware" & vbCrLf & message)
+            End Using
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Reads every register named in Dut.RegPropertyNames from the selected chip into the register read/write log.
+    ''' </summary>
+    Private Sub BtnReadAllRawRegisters_Click(sender As Object, e As EventArgs) Handles btnReadAllRawRegisters.Click
+        If IsNothing(Dut) Then Exit Sub
+        btnReadAllRawRegisters.Enabled = False
+        Try
+            Dim checkBoard As Boolean = False
+            OpenBoard(checkBoard)
+            ' Held off so that the board is not closed between the reads.
+            TmrAutoClose.Enabled = False
+            Dim chipAddress As Integer = Convert.ToInt32(cbChipAddress.Items(cbChipAddress.SelectedIndex))
+            For Each registerName In Dut.RegPropertyNames
+                Dim register As Byte = CByte(Dut.GetPropertyValue(registerName))
+                Dim value As UShort = Dut.ReadRegister(register)
+                logDegugRegisterObj.AddAddressedLogEntry(LogWindow.ReadWriteEnum.READ, chipAddress, registerName, value)
+            Next
+        Catch ex As Exception
+            Using New CenteredMessageBox(Me)
+                MessageBox.Show("There was an exception reading current values from the chip." & vbCrLf & ex.Message, "Error reading values from device", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End Using
+        End Try
+        TmrAutoClose.Enabled = True
+        btnReadAllRawRegisters.Enabled = True
+    End Sub
+
+    Private Sub BtnClearDebugRegLog_Click(sender As Object, e As EventArgs) Handles btnClearDebugRegLog.Click
+        logDegugRegisterObj.ClearLogDisplay()
+    End Sub
+
     Private Sub OpenSettingsFileMenuItem_Click(sender As Object, e As EventArgs) Handles OpenSettingsFileMenuItem.Click
         If Not IsNothing(Dut) Then
             Dim tFD As OpenFileDialog = New OpenFileDialog With {
@@ -477,6 +628,36 @@ Partial Public Class Form1
         End Try
         btnSpiAddrSearch.Enabled = True
         TmrAutoClose.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Reads and writes go to the chip at the chosen SPI address. A choice made by the user is announced; the SPI
+    ''' search lowers showAddressChangeDialog while it selects the address it found.
+    ''' </summary>
+    Private Sub CbChipAddress_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbChipAddress.SelectedIndexChanged
+        If IsNothing(Dut) Or cbChipAddress.SelectedIndex < 0 Then Exit Sub
+        Dut.ChipAddress = Convert.ToByte(cbChipAddress.Items(cbChipAddress.SelectedIndex))
+        If showAddressChangeDialog And GUI_DISPLAYED Then
+            Using New CenteredMessageBox(Me)
+                MessageBox.Show($"Reads and writes now go to the device at SPI address {Dut.ChipAddress}.{vbCrLf}The controls still show the previous device's values; click Read Values to update them.", "Chip address changed", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            End Using
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The SPI write clock rate follows the choice; OpenBoard applies it again to a newly set up board.
+    ''' </summary>
+    Private Sub CbChipWriteMHz_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbChipWriteMHz.SelectedIndexChanged
+        If IsNothing(Dut) Or cbChipWriteMHz.SelectedIndex < 0 Then Exit Sub
+        Dut.WriteFrequencyMHz = Convert.ToDouble(cbChipWriteMHz.Items(cbChipWriteMHz.SelectedIndex), CultureInfo.InvariantCulture)
+    End Sub
+
+    ''' <summary>
+    ''' The SPI read clock rate follows the choice; OpenBoard applies it again to a newly set up board.
+    ''' </summary>
+    Private Sub CbChipReadMHz_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbChipReadMHz.SelectedIndexChanged
+        If IsNothing(Dut) Or cbChipReadMHz.SelectedIndex < 0 Then Exit Sub
+        Dut.ReadFrequencyMHz = Convert.ToDouble(cbChipReadMHz.Items(cbChipReadMHz.SelectedIndex), CultureInfo.InvariantCulture)
     End Sub
 
     ''' <summary>
@@ -625,6 +806,30 @@ Partial Public Class Form1
 
     Private Sub ProgramGainLutToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ProgramGainLutToolStripMenuItem.Click
         WriteGainLutTableContinuous()
+    End Sub
+
+    ''' <summary>
+    ''' Presets menu: Standby sets STANDBY; the others put TRX under register control, leave standby, select the LO
+    ''' multiplier (2X or 4X), enable the LO, choose transmit or receive (and the receive path) and enable the paths.
+    ''' Each field goes through its control, so it is written to the chip and shown.
+    ''' </summary>
+    Private Sub PresetToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles StandbyPresetToolStripMenuItem.Click,
+        Transmit2xPresetToolStripMenuItem.Click, Transmit4xPresetToolStripMenuItem.Click, Receive2xPresetToolStripMenuItem.Click,
+        Receive4xPresetToolStripMenuItem.Click, ReceivePath22xPresetToolStripMenuItem.Click, ReceivePath24xPresetToolStripMenuItem.Click
+        If sender Is StandbyPresetToolStripMenuItem Then
+            UpdateControlAndHardware(chkLblCtrlCfgStandby, 1)
+            Exit Sub
+        End If
+        Dim transmit As Boolean = sender Is Transmit2xPresetToolStripMenuItem Or sender Is Transmit4xPresetToolStripMenuItem
+        Dim lo4x As Boolean = sender Is Transmit4xPresetToolStripMenuItem Or sender Is Receive4xPresetToolStripMenuItem Or sender Is ReceivePath24xPresetToolStripMenuItem
+        Dim path2 As Boolean = sender Is ReceivePath22xPresetToolStripMenuItem Or sender Is ReceivePath24xPresetToolStripMenuItem
+        UpdateControlAndHardware(chkLblCtrlCfgTrxSel, 0)
+        UpdateControlAndHardware(chkLblCtrlCfgStandby, 0)
+        UpdateControlAndHardware(chkLblCtrlCfgLoSel, If(lo4x, 1, 0))
+        UpdateControlAndHardware(chkLblCtrlCfgLoEn, 1)
+        If Not transmit Then UpdateControlAndHardware(chkLblRxSel, If(path2, 1, 0))
+        UpdateControlAndHardware(chkLblCtrlCfgTrn, If(transmit, 1, 0))
+        UpdateControlAndHardware(chkCtrlCfgTrxEn, 1)
     End Sub
 
 End Class
