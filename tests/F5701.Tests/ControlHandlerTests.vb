@@ -92,7 +92,7 @@ Public Class ControlHandlerTests
             driver.Click(driver.Form.btnReadAllRawRegisters)
             Dim lines = driver.Form.txtRegisterRdWrLog.Lines.Where(Function(l) l.Contains(" READ ")).ToList
             Assert.Equal(driver.Dut().RegPropertyNames.Count, lines.Count)
-            Assert.Contains(lines, Function(l) l.EndsWith("REG_CHIP_ID_ADDR     0x1115 "))
+            Assert.Contains(lines, Function(l) l.EndsWith("REG_CHIP_ID_ADDR     0x5111 "))
             driver.Click(driver.Form.btnClearDebugRegLog)
             Assert.Equal("", driver.Form.txtRegisterRdWrLog.Text)
         End Using
@@ -102,7 +102,7 @@ Public Class ControlHandlerTests
     Public Sub ReadChipIdShowsTheIdFieldsOfTheChip()
         Using driver As New FormDriver()
             driver.Click(driver.Form.btnReadChipId)
-            Assert.Equal("0x1115", driver.Form.txtChipId.Text)
+            Assert.Equal("0x5111", driver.Form.txtChipId.Text)
             Assert.Equal({"1", "1", "1", "1", "1"}, {driver.Form.txtIdClass.Text, driver.Form.txtIdFreq.Text, driver.Form.txtBaseRev.Text,
                                                      driver.Form.txtMetalRev.Text, driver.Form.txtIdVariant.Text})
         End Using
