@@ -525,7 +525,7 @@ Partial Public Class Form1
         btnReadDevice.Focus()
     End Sub
 
-    Private Sub BtnUpdateAll_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnUpdateAllRegister.Click, btnUpdateAllBitField.Click
+    Private Sub BtnUpdateAll_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnUpdateAllRegister.Click, btnUpdateAllBitField.Click, btnUpdateDevice.Click
         btnUpdateAllRegister.Enabled = False
 
         If Not IsNothing(Dut) Then

@@ -48,6 +48,19 @@ Friend Class FormDriver
         End While
     End Sub
 
+    ''' <summary>
+    ''' Clicks a button as a user does: the tab pages holding it come to the front first, as a hidden button takes
+    ''' no click.
+    ''' </summary>
+    Public Sub Click(button As Button)
+        Dim parent As Control = button.Parent
+        While parent IsNot Nothing
+            If TypeOf parent Is TabPage Then CType(parent.Parent, TabControl).SelectedTab = CType(parent, TabPage)
+            parent = parent.Parent
+        End While
+        button.PerformClick()
+    End Sub
+
     Public Function Dut() As F5701_DLL.F5701
         Return Form.Dut
     End Function
@@ -70,7 +83,7 @@ Friend Class FormDriver
         For Each openForm As Form In Application.OpenForms.Cast(Of Form).ToList
             If openForm.GetType.Name <> "MessageBoxForm" Then Continue For
             Messages.Add(String.Join(" ", openForm.Controls.Cast(Of Control).Select(Function(c) c.Text)) & " " & MessageText(openForm))
-            Dim hasYes = openForm.Controls.OfType(Of Button).Any(Function(b) b.DialogResult = DialogResult.Yes)
+            Dim hasYes = openForm.Controls.OfType(Of Button).Any(Function(b) b.DialogResult = DialogResult.Yes OrElse b.Text = "Yes")
             openForm.DialogResult = If(hasYes AndAlso Answers.Count > 0, Answers.Dequeue, If(hasYes, DialogResult.Yes, DialogResult.OK))
         Next
     End Sub
