@@ -81,12 +81,13 @@ Friend Class FormDriver
     Private Sub CloseMessageBox(sender As Object, e As EventArgs)
         For Each openForm As Form In Application.OpenForms.Cast(Of Form).ToList
             If openForm Is Form Then Continue For
-            If openForm.GetType.Name <> "MessageBoxForm" Then
+            If openForm.GetType.Assembly Is GetType(Form1).Assembly Then
                 ' A dialog of the program (help, drivers): recorded by its title and closed.
                 Messages.Add(openForm.Text)
                 openForm.Close()
                 Continue For
             End If
+            If openForm.GetType.Name <> "MessageBoxForm" Then Continue For
             Messages.Add(String.Join(" ", openForm.Controls.Cast(Of Control).Select(Function(c) c.Text)) & " " & MessageText(openForm))
             ' Mono's Yes button carries no DialogResult (its click handler sets the form's), so it is known by its text.
             Dim hasYes = openForm.Controls.OfType(Of Button).Any(Function(b) b.DialogResult = DialogResult.Yes OrElse b.Text = "Yes")
