@@ -1003,9 +1003,7 @@ Partial Public Class Form1
             For Each fieldName In fieldNames
                 Dim fieldProperty = Dut.GetType.GetProperty(fieldName, bindingFlag)
                 If IsNothing(fieldProperty) OrElse Not fieldProperty.CanRead Then Continue For
-                Dim value As UShort = Dut.GetPropertyValue(fieldName)
-                logBitFieldObj.AddAddressedLogEntry(LogWindow.ReadWriteEnum.READ, chipAddress, fieldName, value)
-                DutClass_ValueChanged(Dut, New PropertyChangedEventArgs(fieldName))
+                ShowFieldReadFromDevice(fieldName, chipAddress)
                 UpdateProgressBar()
             Next
             ToolStripSentLabel.Text = "Device Values Read!"
@@ -1020,6 +1018,14 @@ Partial Public Class Form1
         If TmrProgressBarClear.Enabled Then TmrProgressBarClear.Enabled = False
         TmrProgressBarClear.Enabled = True
         TmrAutoClose.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Reads one field from the chip through its property getter, logs it and shows it in the controls mapped to it.
+    ''' </summary>
+    Private Sub ShowFieldReadFromDevice(fieldName As String, chipAddress As Integer)
+        logBitFieldObj.AddAddressedLogEntry(LogWindow.ReadWriteEnum.READ, chipAddress, fieldName, Dut.GetPropertyValue(fieldName))
+        DutClass_ValueChanged(Dut, New PropertyChangedEventArgs(fieldName))
     End Sub
 
     ''' <summary>

@@ -76,8 +76,7 @@ Partial Public Class Form1
         Dim chipAddress As Integer = Convert.ToInt32(cbChipAddress.Items(cbChipAddress.SelectedIndex))
         Try
             For Each fieldName In {"LUT_PTR", "LUT_TRN"}
-                logBitFieldObj.AddAddressedLogEntry(LogWindow.ReadWriteEnum.READ, chipAddress, fieldName, Dut.GetPropertyValue(fieldName))
-                DutClass_ValueChanged(Dut, New System.ComponentModel.PropertyChangedEventArgs(fieldName))
+                ShowFieldReadFromDevice(fieldName, chipAddress)
             Next
         Catch ex As Exception
             Using New CenteredMessageBox(Me)
