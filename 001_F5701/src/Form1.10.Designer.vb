@@ -465,7 +465,7 @@ Partial Class Form1
         '
         Me.nudRxSwBias2.Anchor = System.Windows.Forms.AnchorStyles.None
         Me.nudRxSwBias2.Location = New System.Drawing.Point(147, 39)
-        Me.nudRxSwBias2.Maximum = New Decimal(New Integer() {7, 0, 0, 0})
+        Me.nudRxSwBias2.Maximum = New Decimal(New Integer() {3, 0, 0, 0})
         Me.nudRxSwBias2.MinimumSize = New System.Drawing.Size(60, 0)
         Me.nudRxSwBias2.Name = "nudRxSwBias2"
         Me.nudRxSwBias2.Size = New System.Drawing.Size(60, 20)

@@ -631,7 +631,7 @@ Partial Class Form1
         '
         Me.cbCtrlCfgStrobeProg.Anchor = System.Windows.Forms.AnchorStyles.None
         Me.cbCtrlCfgStrobeProg.FormattingEnabled = True
-        Me.cbCtrlCfgStrobeProg.Items.AddRange(New Object() {"000: Latch Buf", "001: TRX Tog", "010: TRX Tog", "011: TRX Tog", "100: LUT Inc", "101: LUT Inc", "111: LUT Inc"})
+        Me.cbCtrlCfgStrobeProg.Items.AddRange(New Object() {"000: Latch Buf", "001: TRX Tog", "010: TRX Tog", "011: TRX Tog", "100: LUT Inc", "101: LUT Inc", "110: LUT Inc"})
         Me.cbCtrlCfgStrobeProg.Location = New System.Drawing.Point(89, 39)
         Me.cbCtrlCfgStrobeProg.Margin = New System.Windows.Forms.Padding(2, 0, 0, 0)
         Me.cbCtrlCfgStrobeProg.MinimumSize = New System.Drawing.Size(70, 0)

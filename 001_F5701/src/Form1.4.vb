@@ -234,6 +234,7 @@ Partial Public Class Form1
 
         'create a new instance of Dut. 
         Dut = New F5701_DLL.F5701
+        Dut.ChipAddress = Convert.ToByte(cbChipAddress.SelectedItem)
 
         'theoretically unnecessary, but lets be safe...
         VerifyEveryWriteToolStripMenuItem.Checked = False

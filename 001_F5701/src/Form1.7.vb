@@ -397,9 +397,11 @@ Partial Public Class Form1
             ' The folder is remembered even when the load then fails.
             gainLutOpenPath = System.IO.Path.GetDirectoryName(FileName)
             Try
-                ' gainLut is replaced only when the constructor succeeds; on failure the
+                ' gainLut is replaced only when the new table loaded; on failure the
                 ' previously loaded table stays in use.
-                gainLut = New F57xx_GainLut(FileName, Me)
+                Dim loadedLut As New F57xx_GainLut(FileName, Me)
+                If loadedLut.LutFileName = "" Then Exit Try
+                gainLut = loadedLut
                 Using New CenteredMessageBox(Me)
                     MessageBox.Show("Gain lookup table loaded successfully.", "Gain lookup table load completed", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 End Using

@@ -473,7 +473,7 @@ Partial Class Form1
         Me.trkRxVga1GainCtrl.Dock = System.Windows.Forms.DockStyle.Fill
         Me.trkRxVga1GainCtrl.Location = New System.Drawing.Point(171, 50)
         Me.trkRxVga1GainCtrl.Margin = New System.Windows.Forms.Padding(0)
-        Me.trkRxVga1GainCtrl.maxValue = 15
+        Me.trkRxVga1GainCtrl.maxValue = 31
         Me.trkRxVga1GainCtrl.MinimumSize = New System.Drawing.Size(180, 30)
         Me.trkRxVga1GainCtrl.minValue = 0
         Me.trkRxVga1GainCtrl.Name = "trkRxVga1GainCtrl"
@@ -804,7 +804,7 @@ Partial Class Form1
         Me.trkRxVga2GainCtrl.Dock = System.Windows.Forms.DockStyle.Fill
         Me.trkRxVga2GainCtrl.Location = New System.Drawing.Point(171, 46)
         Me.trkRxVga2GainCtrl.Margin = New System.Windows.Forms.Padding(0)
-        Me.trkRxVga2GainCtrl.maxValue = 15
+        Me.trkRxVga2GainCtrl.maxValue = 31
         Me.trkRxVga2GainCtrl.MinimumSize = New System.Drawing.Size(180, 30)
         Me.trkRxVga2GainCtrl.minValue = 0
         Me.trkRxVga2GainCtrl.Name = "trkRxVga2GainCtrl"

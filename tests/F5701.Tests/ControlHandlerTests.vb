@@ -31,6 +31,8 @@ Public Class ControlHandlerTests
             driver.Click(driver.Form.btnReadRegister)
             Assert.Equal(CDec(&H5555), driver.Form.nudRegValue.Value)
             Assert.Contains(driver.Messages, Function(m) m.Contains("SPI address 5"))
+            driver.Form.ResetFtdiBoardSyncGui()
+            Assert.Equal(5, CInt(driver.Dut().ChipAddress))
         End Using
         probe.Close()
     End Sub

@@ -67,6 +67,7 @@ Public Class FieldControlTests
             driver.Form.chkIncludeGainLUT.Checked = False
             driver.Click(driver.Form.btnSetDefaults)
             Assert.Equal({defaultBias, defaultBias}, {chip.TX_PA_BIAS, CUShort(driver.Form.nudTxPaBias.Value)})
+            Assert.Equal({31, 31}, {driver.Form.trkRxVga1GainCtrl.Value, driver.Form.trkRxVga2GainCtrl.Value})
             Assert.Equal(0, CInt(chip.ReadLocalLut_RxFeStruct(0, 0).Lna2GainValue))
             driver.Form.chkIncludeGainLUT.Checked = True
             driver.Click(driver.Form.btnSetDefaults)
@@ -188,7 +189,7 @@ Public Class FieldControlTests
     ''' <summary>
     ''' Answers the next file dialog as a user does: types the path into the file name box and presses Save or Open.
     ''' </summary>
-    Private Shared Sub AnswerFileDialog(path As String)
+    Friend Shared Sub AnswerFileDialog(path As String)
         Dim answer As New Timer With {.Interval = 100}
         AddHandler answer.Tick,
             Sub()

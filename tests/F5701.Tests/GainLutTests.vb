@@ -48,11 +48,19 @@ Public Class GainLutTests
     End Sub
 
     <Fact>
-    Public Sub CsvWithWrongColumnCountIsRefused()
+    Public Sub LoadMenuPutsAGoodCsvInUseAndKeepsTheTableWhenACsvIsRefused()
         Using driver As New FormDriver()
-            Dim lut As New F57xx_GainLut(WriteCsv(0, 14), driver.Form)
-            Assert.Equal(0, CInt(lut.LutVgaSize))
+            FieldControlTests.AnswerFileDialog(WriteCsv(5))
+            driver.Form.OpenGainLutMenuItem.PerformClick()
+            Dim inUse = driver.Field(Of F57xx_GainLut)("gainLut")
+            Assert.Equal(5, CInt(inUse.GetLookupTableVgaEntry(0).Vga1CtrlValue))
+            Assert.Contains("Gain lookup table loaded successfully.", driver.Messages.Last)
+            driver.Messages.Clear()
+            FieldControlTests.AnswerFileDialog(WriteCsv(0, 14))
+            driver.Form.OpenGainLutMenuItem.PerformClick()
+            Assert.Same(inUse, driver.Field(Of F57xx_GainLut)("gainLut"))
             Assert.Contains(driver.Messages, Function(m) m.Contains("Incorrect number of columns"))
+            Assert.DoesNotContain(driver.Messages, Function(m) m.Contains("loaded successfully"))
         End Using
     End Sub
 
