@@ -61,7 +61,7 @@ Public Class F57xx_GainLut
                 Dim lute As New Dictionary(Of UInt32, F5701_DLL.F5701.LutEntryFe)
                 ' ReadWrite sharing lets the file be read while another process has it open for
                 ' writing.
-                Dim lutConfigFile As IO.FileStream = IO.File.Open(value, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.ReadWrite)
+                Using lutConfigFile As IO.FileStream = IO.File.Open(value, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.ReadWrite)
                 Dim LutReader As New IO.StreamReader(lutConfigFile)
 
                 ' Read through the entire LUT file in
@@ -219,6 +219,7 @@ Public Class F57xx_GainLut
 
                 ' Close the LUT file
                 lutConfigFile.Close()
+                End Using
 
                 ' Make sure the LUT file contains exactly 2^7 rows
                 If lutRowCount <> ROW_COUNT Then
