@@ -985,7 +985,7 @@ Partial Class Form1
         '
         Me.nudAdcClkHigh.Anchor = System.Windows.Forms.AnchorStyles.None
         Me.nudAdcClkHigh.Location = New System.Drawing.Point(201, 36)
-        Me.nudAdcClkHigh.Maximum = New Decimal(New Integer() {5, 0, 0, 0})
+        Me.nudAdcClkHigh.Maximum = New Decimal(New Integer() {15, 0, 0, 0})
         Me.nudAdcClkHigh.MinimumSize = New System.Drawing.Size(60, 0)
         Me.nudAdcClkHigh.Name = "nudAdcClkHigh"
         Me.nudAdcClkHigh.Size = New System.Drawing.Size(60, 20)
