@@ -71,6 +71,11 @@ Partial Public Class Form1
                     Application.DoEvents()
                 End If
 
+                If chkAdcCtrlAdcStart.Checked = True Then
+                    chkAdcCtrlAdcStart.Checked = False
+                    Application.DoEvents()
+                End If
+
                 Dim valueAdc As UInt16
                 ' The sum is kept in UInt32 because many UInt16 samples added together would
                 ' exceed the UInt16 range.
@@ -638,7 +643,7 @@ Partial Public Class Form1
 
     Private Sub BtnReadAllBitFields_Click(sender As Object, e As EventArgs) Handles btnReadAllBitField.Click
         Try
-            btnReadAllRegister.Enabled = False
+            btnReadAllBitField.Enabled = False
             If Not IsNothing(Dut) Then
 
                 ToolStripProgressBar.Value = 0
@@ -671,7 +676,7 @@ Partial Public Class Form1
                 MessageBox.Show("There was an exception reading current values from the chip." & vbCrLf & ex.Message, "Error reading values from device", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Using
         Finally
-            btnReadAllRegister.Enabled = True
+            btnReadAllBitField.Enabled = True
         End Try
     End Sub
 
