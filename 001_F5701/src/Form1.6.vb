@@ -265,6 +265,11 @@ Partial Public Class Form1
                 End Using
                 ' Cleared before the early exit, so later value changes are not suppressed.
                 CONTROL_CHANGED_VALUE = False
+                masterControl.ResumeLayout(False)
+                For Each resumeName As String In csData.GetChildControlNames
+                    Me.Controls.Find(resumeName, True)(0).ResumeLayout(False)
+                Next
+                Me.ResumeLayout(True)
                 Exit Sub
             End Try
         Else
@@ -590,7 +595,7 @@ Partial Public Class Form1
     Private Sub BtnSpiAddrSearch_Click(sender As Object, e As EventArgs) Handles btnSpiAddrSearch.Click
         btnSpiAddrSearch.Enabled = False
         ' The auto-close timer stays off for the whole search. It is switched back on at the end,
-        ' even after an exception, because the Catch is empty.
+        ' even after an exception, because the Catch does not leave the Sub.
         TmrAutoClose.Enabled = False
         Try
             Dim isSuppressed As Boolean = False
@@ -625,6 +630,9 @@ Partial Public Class Form1
                 End Using
             End If
         Catch ex As Exception
+            Using New CenteredMessageBox(Me)
+                MessageBox.Show("Unable to search the SPI bus for device addresses." & vbCrLf & ex.Message, "Error searching device address", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End Using
         End Try
         btnSpiAddrSearch.Enabled = True
         TmrAutoClose.Enabled = True
@@ -706,6 +714,9 @@ Partial Public Class Form1
                 End Using
             End If
         Catch ex As Exception
+            Using New CenteredMessageBox(Me)
+                MessageBox.Show("Unable to detect the device type." & vbCrLf & ex.Message, "Error identifying device type", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End Using
         End Try
         TmrAutoClose.Enabled = True
         btnAutoDetectDevice.Enabled = True
