@@ -205,6 +205,7 @@ Partial Public Class Form1
 
         Dim success As Boolean = False
         OpenBoard(success)
+        Dim writeFailed As Boolean = False
 
         Try
             TmrProgressBarClear.Enabled = False
@@ -248,6 +249,7 @@ Partial Public Class Form1
             Next
             Application.DoEvents()
         Catch ex As Exception
+            writeFailed = True
             ' Reports the inner exception when there is one, since the wrapping exception's text
             ' is less specific.
             If Not IsNothing(ex.InnerException) Then
@@ -265,13 +267,16 @@ Partial Public Class Form1
             End If
         End Try
 
-        ' Forced to full after the loops, including when a write threw and the loops stopped
-        ' early.
-        ToolStripProgressBar.Value = 256
-        Me.Invoke(Sub()
-                      UpdateProgressBar()
-                  End Sub)
-        ToolStripSentLabel.Text = "Gain LUT Data Programmed!"
+        ' Forced to full after the loops only when every write completed.
+        If Not writeFailed Then
+            ToolStripProgressBar.Value = 256
+            Me.Invoke(Sub()
+                          UpdateProgressBar()
+                      End Sub)
+            ToolStripSentLabel.Text = "Gain LUT Data Programmed!"
+        Else
+            ToolStripSentLabel.Text = "Gain LUT Data programming failed."
+        End If
         ToolStripSentLabel.ForeColor = Color.Black
         ' Toggling off then on restarts the clear timer from zero.
         If TmrProgressBarClear.Enabled Then TmrProgressBarClear.Enabled = False
@@ -299,6 +304,7 @@ Partial Public Class Form1
 
         Dim success As Boolean = False
         OpenBoard(success)
+        Dim writeFailed As Boolean = False
 
         TmrProgressBarClear.Enabled = False
         Dim v As Integer = 127
@@ -344,6 +350,7 @@ Partial Public Class Form1
             End If
 
         Catch ex As Exception
+            writeFailed = True
             If Not IsNothing(ex.InnerException) Then
                 logBitFieldObj.AddAddressedLogEntry(Convert.ToInt32(cbChipAddress.Items(cbChipAddress.SelectedIndex)), logBitFieldObj.RemoveTextUpToColon(ex.InnerException.Message))
                 Using New CenteredMessageBox(Me)
@@ -359,12 +366,16 @@ Partial Public Class Form1
             End If
         End Try
 
-        ' Also reached after the Catch, so the "Programmed" status text and timers are set after a
+        ' Also reached after the Catch, so the status text and timers are set after a
         ' failed write too.
         Me.Invoke(Sub()
                       UpdateProgressBar()
                   End Sub)
-        ToolStripSentLabel.Text = "Gain LUT Data Programmed!"
+        If Not writeFailed Then
+            ToolStripSentLabel.Text = "Gain LUT Data Programmed!"
+        Else
+            ToolStripSentLabel.Text = "Gain LUT Data programming failed."
+        End If
         ToolStripSentLabel.ForeColor = Color.Black
         If TmrProgressBarClear.Enabled Then TmrProgressBarClear.Enabled = False
         TmrProgressBarClear.Enabled = True
