@@ -136,7 +136,7 @@ Public Class LogWindow
 
     Sub AddFastBeamLocalLogEntry(ByRef readWrite As ReadWriteEnum, ByRef chipAddress As Integer, ByRef index As UInteger, ByRef hv As Byte, ByRef channel As Byte)
         If chkEnable.Checked = True Then
-            Dim logTxt As String = String.Format("{0, -20} {1,5}    0x{2, 2:X2} {3, 5}     0x{4, 4:X4} 0x{5, 4:X4} {6}", GetDateTimeStamp, readWrite.ToString, chipAddress, "FBS", index, channel, vbCrLf)
+            Dim logTxt As String = String.Format("{0, -20} {1,5}    0x{2, 2:X2} {3, 5}     0x{4, 4:X4} 0x{5, 2:X2} 0x{6, 4:X4} {7}", GetDateTimeStamp, readWrite.ToString, chipAddress, "FBS", index, hv, channel, vbCrLf)
             txtBoxObj.AppendText(logTxt)
             Dim nLines As Integer = txtBoxObj.Lines.Length
         End If
@@ -258,7 +258,7 @@ Public Class LogWindow
 
     Sub AddAddressedLogEntry(ByRef readWrite As ReadWriteEnum, ByRef chipAddress As Integer, ByRef logFieldName As String, ByRef logValue As Single)
         If chkEnable.Checked = True Then
-            Dim logTxt As String = String.Format("{0, -20} {1,5}    0x{2, 2:X2} {3, 20}     0x{4, 4} {5}", GetDateTimeStamp, readWrite.ToString, chipAddress, logFieldName, logValue, vbCrLf)
+            Dim logTxt As String = String.Format("{0, -20} {1,5}    0x{2, 2:X2} {3, 20}       {4, 4} {5}", GetDateTimeStamp, readWrite.ToString, chipAddress, logFieldName, logValue, vbCrLf)
             txtBoxObj.AppendText(logTxt)
             Dim nLines As Integer = txtBoxObj.Lines.Length
         End If
@@ -266,7 +266,7 @@ Public Class LogWindow
 
     Sub AddAddressedLogEntry(ByRef readWrite As ReadWriteEnum, ByRef chipAddress As Integer, ByRef logFieldName As String, ByRef logValue As Double)
         If chkEnable.Checked = True Then
-            Dim logTxt As String = String.Format("{0, -20} {1,5}    0x{2, 2:X2} {3, 20}     0x{4, 4} {5}", GetDateTimeStamp, readWrite.ToString, chipAddress, logFieldName, logValue, vbCrLf)
+            Dim logTxt As String = String.Format("{0, -20} {1,5}    0x{2, 2:X2} {3, 20}       {4, 4} {5}", GetDateTimeStamp, readWrite.ToString, chipAddress, logFieldName, logValue, vbCrLf)
             txtBoxObj.AppendText(logTxt)
             Dim nLines As Integer = txtBoxObj.Lines.Length
         End If
@@ -274,7 +274,7 @@ Public Class LogWindow
 
     Sub AddAddressedLogEntry(ByRef readWrite As ReadWriteEnum, ByRef chipAddress As Integer, ByRef logFieldName As String, ByRef logValue As Decimal)
         If chkEnable.Checked = True Then
-            Dim logTxt As String = String.Format("{0, -20} {1,5}    0x{2, 2:X2} {3, 20}     0x{4, 4} {5}", GetDateTimeStamp, readWrite.ToString, chipAddress, logFieldName, logValue, vbCrLf)
+            Dim logTxt As String = String.Format("{0, -20} {1,5}    0x{2, 2:X2} {3, 20}       {4, 4} {5}", GetDateTimeStamp, readWrite.ToString, chipAddress, logFieldName, logValue, vbCrLf)
             txtBoxObj.AppendText(logTxt)
             Dim nLines As Integer = txtBoxObj.Lines.Length
         End If
@@ -300,16 +300,18 @@ Public Class LogWindow
     Sub AddLogEntry(ByRef readWrite As ReadWriteEnum, ByRef regAddr As Byte, ByRef logValue As Byte)
         If chkEnable.Checked = True Then
             ' The time is taken once so the printed stamp and the repeat test use the same call.
-            Dim pTime As String = GetDateTimeStamp()
+            currentDateTime = Now
+            Dim pTime As String = currentDateTime.ToString("MMddyy HH:mm:ss:ff")
             Dim deltaTime As TimeSpan = currentDateTime - lastDateTime
             ' An entry is dropped when it repeats the register and value last logged by this
             ' overload. lastRegister and lastValue change only here, so other overloads do not
             ' reset the check. Both start at zero, so a first entry of register 0x00 with value
             ' 0x00 is dropped unless the time test passes.
-            If Not (regAddr = lastRegister) OrElse Not (logValue = lastValue) OrElse (deltaTime.Milliseconds >= 10) Then
+            If Not (regAddr = lastRegister) OrElse Not (logValue = lastValue) OrElse (deltaTime.TotalMilliseconds >= 10) Then
                 Dim logTxt As String = String.Format("{0, -20} {1,5}                        0x{2, 2:X2}      0x{3, 2:X2} {4}", pTime, readWrite.ToString, regAddr, logValue, vbCrLf)
                 lastRegister = regAddr
                 lastValue = logValue
+                lastDateTime = currentDateTime
                 txtBoxObj.AppendText(logTxt)
             End If
         End If
@@ -332,7 +334,7 @@ Public Class LogWindow
     ''' <param name="logFieldName">String containing the log field verbiage.</param>
     Sub AddLogEntry(ByRef readWrite As ReadWriteEnum, ByRef logFieldName As String)
         If chkEnable.Checked = True Then
-            Dim logTxt As String = String.Format("{0, -20} {1,5}        {2, 20}         0x{3, 2:X2}", GetDateTimeStamp, readWrite.ToString, logFieldName, vbCrLf)
+            Dim logTxt As String = String.Format("{0, -20} {1,5}        {2, 20} {3}", GetDateTimeStamp, readWrite.ToString, logFieldName, vbCrLf)
             txtBoxObj.AppendText(logTxt)
             Dim nLines As Integer = txtBoxObj.Lines.Length
         End If
