@@ -414,23 +414,31 @@ Public Class calneTia
         'then do general checks
         If (trkBarValue * SCALE_FACTOR - minValue) Mod _changeIncrement <> 0 Then
             ' trkBarValue still holds the value read before skipping. Moving up rounds to the next
-            ' multiple of the increment and moving down rounds to the one below. With increment 4,
+            ' step counted from the minimum and moving down rounds to the one below. With increment 4,
             ' going from 4 to 6 gives 8, and going from 8 to 6 gives 4.
             If trkBarValue > _previousValue Then
-                trkBarValue = trkBarValue - (trkBarValue Mod _changeIncrement) + _changeIncrement
+                trkBarValue = trkBarValue - ((trkBarValue - minValue) Mod _changeIncrement) + _changeIncrement
                 If trkBarValue > maxValue Then
-                    ' Rounding up past the maximum falls back to the highest multiple at or below
+                    ' Rounding up past the maximum falls back to the highest step at or below
                     ' it. With maximum 10 and increment 4, the result is 8.
-                    If maxValue Mod _changeIncrement = 0 Then trkBarValue = maxValue Else trkBarValue = maxValue - (maxValue Mod _changeIncrement)
+                    If (maxValue - minValue) Mod _changeIncrement = 0 Then trkBarValue = maxValue Else trkBarValue = maxValue - ((maxValue - minValue) Mod _changeIncrement)
                 End If
             Else
-                trkBarValue = trkBarValue - (trkBarValue Mod _changeIncrement)
+                trkBarValue = trkBarValue - ((trkBarValue - minValue) Mod _changeIncrement)
                 If trkBarValue < minValue Then trkBarValue = minValue
             End If
             ' The snapped value is written back to the trackbar, so it also goes through the
             ' trackbar's range handling.
-            gTrkBar1.Value = trkBarValue * SCALE_FACTOR
-            textBox1.Text = (trkBarValue * SCALE_FACTOR).ToString(_textBoxStringFormat)
+            gTrkBar1.Value = trkBarValue
+            If gTrkBar1.ValueDivisor = gTrackBar.eValueDivisor.e1 Then
+                textBox1.Text = ((gTrkBar1.Value * SCALE_FACTOR) + OFFSET_VALUE).ToString(_textBoxStringFormat)
+            ElseIf gTrkBar1.ValueDivisor = gTrackBar.eValueDivisor.e10 Then
+                textBox1.Text = (((gTrkBar1.Value * SCALE_FACTOR) / 10.0) + OFFSET_VALUE).ToString(_textBoxStringFormat)
+            ElseIf gTrkBar1.ValueDivisor = gTrackBar.eValueDivisor.e100 Then
+                textBox1.Text = (((gTrkBar1.Value * SCALE_FACTOR) / 100.0) + OFFSET_VALUE).ToString(_textBoxStringFormat)
+            ElseIf gTrkBar1.ValueDivisor = gTrackBar.eValueDivisor.e1000 Then
+                textBox1.Text = (((gTrkBar1.Value * SCALE_FACTOR) / 1000.0) + OFFSET_VALUE).ToString(_textBoxStringFormat)
+            End If
         Else
             'Else preserve the format string
             If gTrkBar1.ValueDivisor = gTrackBar.eValueDivisor.e1 Then
@@ -483,13 +491,13 @@ Public Class calneTia
             If gTrkBar1.ValueDivisor = gTrackBar.eValueDivisor.e1 Then
                 ' The divisor is undone by multiplying, so 2.5 typed with e10 and scale 1 becomes
                 ' 25.
-                txtValue = (txtValue * SCALE_FACTOR) + OFFSET_VALUE
+                txtValue = (txtValue - OFFSET_VALUE) / SCALE_FACTOR
             ElseIf gTrkBar1.ValueDivisor = gTrackBar.eValueDivisor.e10 Then
-                txtValue = ((txtValue * SCALE_FACTOR) * 10) + OFFSET_VALUE
+                txtValue = ((txtValue - OFFSET_VALUE) * 10) / SCALE_FACTOR
             ElseIf gTrkBar1.ValueDivisor = gTrackBar.eValueDivisor.e100 Then
-                txtValue = ((txtValue * SCALE_FACTOR) * 100) + OFFSET_VALUE
+                txtValue = ((txtValue - OFFSET_VALUE) * 100) / SCALE_FACTOR
             ElseIf gTrkBar1.ValueDivisor = gTrackBar.eValueDivisor.e1000 Then
-                txtValue = ((txtValue * SCALE_FACTOR) * 1000) + OFFSET_VALUE
+                txtValue = ((txtValue - OFFSET_VALUE) * 1000) / SCALE_FACTOR
             End If
 
             'FINALLY, enforce the next change requirement
@@ -513,7 +521,7 @@ Public Class calneTia
 
             ''send the text to the track bar
             '' .Value setter in the trackbar handles range checking
-            Dim v As Integer = Math.Round((txtValue - OFFSET_VALUE) / SCALE_FACTOR, 0)
+            Dim v As Integer = Math.Round(txtValue, 0)
             ' Entering the current value still re-runs the handler, so text the user reformatted
             ' is rewritten in the standard form.
             If v = gTrkBar1.Value Then
@@ -558,6 +566,8 @@ Public Class calneTia
     Private Sub textBox1_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles textBox1.KeyPress
 
         Dim newKey As Integer
+        Dim decimalSeparator As String = System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator
+        If e.KeyChar = "."c AndAlso decimalSeparator.Length = 1 Then e.KeyChar = decimalSeparator(0)
         newKey = Asc(e.KeyChar)
 
         ' Enter moves focus to the trackbar, and the text box's Leave handler then parses the
@@ -566,9 +576,9 @@ Public Class calneTia
             e.Handled = True
             Me.gTrkBar1.Focus()      'don't want to draw focus indicator on the numeric up down. highlighting does it for us.
         Else
-            ' Only minus, period, digits and backspace are let through. Letters and other symbols
-            ' are swallowed before they reach the text box.
-            If ((newKey > 44 And newKey < 47) Or (newKey > 47 And newKey < 58) Or newKey = 8) Then
+            ' Only minus, the decimal separator (a typed period becomes it), digits and backspace
+            ' are let through. Letters and other symbols are swallowed before they reach the text box.
+            If ((newKey > 44 And newKey < 47) Or (newKey > 47 And newKey < 58) Or newKey = 8 Or e.KeyChar.ToString() = decimalSeparator) Then
                 '45 is - and 46 is .       48 to 57 are 0 to 9       8 is the backspace key
                 'Do Nothing
             Else
@@ -584,11 +594,11 @@ Public Class calneTia
 
         'Center the textBox VERTICALLY in its cell. Also anchor the textbox to the middle of it's cell. So it shouldn't be moving in the TableLayOut.
         'This code block centers the text box vertically in its cell in the TableLayoutPanel.
-        'Code assumes your textBox is in Column 1 of Row 0.
-        Dim irowY As Integer = 0              ' row 0
+        'Code uses the row your textBox is in: Row 0 when horizontal, Row 1 when vertical.
+        Dim irowY As Integer = TableLayoutPanel1.GetRow(textBox1)              ' row of the text box
         Dim iresult As Integer
-        If TableLayoutPanel1.GetRowHeights.Length > 0 Then
-            ' Row 0's height is used in both orientations. With a 35-pixel row and a 20-pixel box,
+        If irowY >= 0 AndAlso TableLayoutPanel1.GetRowHeights.Length > irowY Then
+            ' The text box's row height is used. With a 35-pixel row and a 20-pixel box,
             ' CInt(7.5) gives a top margin of 8.
             iresult = TableLayoutPanel1.GetRowHeights(irowY)
             Dim curMarginValues As System.Windows.Forms.Padding = textBox1.Margin
