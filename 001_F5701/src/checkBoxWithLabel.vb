@@ -87,7 +87,7 @@ Public Class checkBoxWithLabel
             _TextChecked = v
             If Me.CheckBox1.Checked Then
 
-                If _TextDisplayLocation = TextDisplaySelection.Inline Then
+                If _SeparateLabel = True Then
                     Me.Label1.Text = _TextChecked
                 Else
                     Me.CheckBox1.Text = _TextChecked
@@ -103,7 +103,7 @@ Public Class checkBoxWithLabel
             _TextUnchecked = v
             If Not Me.CheckBox1.Checked Then
 
-                If _TextDisplayLocation = TextDisplaySelection.Inline Then
+                If _SeparateLabel = True Then
                     Me.Label1.Text = _TextUnchecked
                 Else
                     Me.CheckBox1.Text = _TextUnchecked
