@@ -83,7 +83,7 @@ Partial Public Class F5701
         ' two clocked bytes per register. Example: Length 1 gives 5 bytes.
         Dim blockToSend(2 + 2 * Length) As Byte
         blockToSend(0) = &H0
-        blockToSend(1) = ChipAddress And &H7F
+        blockToSend(1) = ChipAddr And &H7F
 
         blockToSend(2) = RegisterAddress And &H7F
 
@@ -199,13 +199,13 @@ Partial Public Class F5701
 
             Dim value As LutEntryTxFe
             'read back the lut entry and check that it is correct. 
-            value = Me.ReadLocalLut_TxFeStruct(LutAddress, ChipAddress)
+            value = Me.ReadLocalLut_TxFeStruct(LutAddress, ChipAddr)
 
             ' Corrects issue on the first read of the device.
             If Not (value.RfVgaGainValue = RfVgaGainValue) Or Not (value.Vga2PtPt2Value = Vga2PtPt2Value) Or Not (value.Vga2BiasValue = Vga2BiasValue) Or Not (value.Vga1BiasValue = Vga1BiasValue) Then
                 ' On a mismatch the entry is read a second time before the attempt is counted as
                 ' failed.
-                value = Me.ReadLocalLut_TxFeStruct(LutAddress, ChipAddress)
+                value = Me.ReadLocalLut_TxFeStruct(LutAddress, ChipAddr)
             End If
 
             ' Readback is compared with the unmasked arguments, so every argument must already fit
@@ -270,11 +270,11 @@ Partial Public Class F5701
 
 
             'read back the lut entry and check that it is correct. 
-            value = Me.ReadLocalLut_RxFeStruct(lutAddress, ChipAddress)
+            value = Me.ReadLocalLut_RxFeStruct(lutAddress, chipAddr)
 
             ' Corrects issue on the first read of the device.
             If Not (value.Lna2FbValue = Lna2FbValue) Or Not (value.Lna2GainValue = Lna2GainValue) Or Not (value.Lna1GainValue = Lna1GainValue) Or Not (value.Vga2BiasValue = vga2BiasValue) Or Not (value.Vga1BiasValue = vga1BiasValue) Then
-                value = Me.ReadLocalLut_RxFeStruct(lutAddress, ChipAddress)
+                value = Me.ReadLocalLut_RxFeStruct(lutAddress, chipAddr)
             End If
 
             If Not (value.Lna2FbValue = Lna2FbValue) Or Not (value.Lna2GainValue = Lna2GainValue) Or Not (value.Lna1GainValue = Lna1GainValue) Or Not (value.Vga2BiasValue = vga2BiasValue) Or Not (value.Vga1BiasValue = vga1BiasValue) Then
@@ -334,11 +334,11 @@ Partial Public Class F5701
 
 
             'read back the lut entry and check that it is correct. 
-            value = Me.ReadLocalLut_TxVgaStruct(LutAddress, ChipAddress)
+            value = Me.ReadLocalLut_TxVgaStruct(LutAddress, ChipAddr)
 
             ' Corrects issue on the first read of the device.
             If Not (value.Vga1RtuneValue = Vga1RtuneValue) Or Not (value.Vga1PtPt2Value = Vga1PtPt2Value) Or Not (value.Vga2CtrlValue = Vga2CtrlValue) Or Not (value.Vga1CtrlValue = Vga1CtrlValue) Or Not (value.VgaSw3p5Value = VgaSw3p5Value) Or Not (value.VgaSw0p25Value = VgaSw0p25Value) Then
-                value = Me.ReadLocalLut_TxVgaStruct(LutAddress, ChipAddress)
+                value = Me.ReadLocalLut_TxVgaStruct(LutAddress, ChipAddr)
             End If
 
             If Not (value.Vga1RtuneValue = Vga1RtuneValue) Or Not (value.Vga1PtPt2Value = Vga1PtPt2Value) Or Not (value.Vga2CtrlValue = Vga2CtrlValue) Or Not (value.Vga1CtrlValue = Vga1CtrlValue) Or Not (value.VgaSw3p5Value = VgaSw3p5Value) Or Not (value.VgaSw0p25Value = VgaSw0p25Value) Then
@@ -398,11 +398,11 @@ Partial Public Class F5701
 
 
             'read back the lut entry and check that it is correct.               
-            value = Me.ReadLocalLut_RxVgaStruct(LutAddress, ChipAddress)
+            value = Me.ReadLocalLut_RxVgaStruct(LutAddress, ChipAddr)
 
             ' Corrects issue on the first read of the device.
             If Not (value.Vga2CtrlValue = Vga2CtrlValue) Or Not (value.Vga1CtrlValue = Vga1CtrlValue) Or Not (value.VgaSw3p5Value = VgaSw3p5Value) Or Not (value.VgaSw0p25Value = VgaSw0p25Value) Then
-                value = Me.ReadLocalLut_RxVgaStruct(LutAddress, ChipAddress)
+                value = Me.ReadLocalLut_RxVgaStruct(LutAddress, ChipAddr)
             End If
 
             If Not (value.Vga2CtrlValue = Vga2CtrlValue) Or Not (value.Vga1CtrlValue = Vga1CtrlValue) Or Not (value.VgaSw3p5Value = VgaSw3p5Value) Or Not (value.VgaSw0p25Value = VgaSw0p25Value) Then
@@ -433,7 +433,7 @@ Partial Public Class F5701
         ' written to consecutive LUT locations starting at lutAddress.
         Dim blockToSend(1 + 2 + 2 * length - 1) As Byte
         blockToSend(0) = &HC0
-        blockToSend(1) = ChipAddress And &H7F
+        blockToSend(1) = chipAddr And &H7F
         blockToSend(2) = (lutAddress And &H7F)
 
         Dim count As Integer = 3
@@ -521,7 +521,7 @@ Partial Public Class F5701
         ' &HE0 reads back VGA entries written with &HC0. Bytes 3 and 4 carry the entry while the
         ' header is clocked out.
         blockToSend(0) = &HE0
-        blockToSend(1) = Me.ChipAddress And &H7F
+        blockToSend(1) = chipAddress And &H7F
         blockToSend(2) = lutAddress And &H7F
 
         If pvt_readClockFrequencyMHz <> pvt_clockFrequencyMHz Then
@@ -551,7 +551,7 @@ Partial Public Class F5701
 
         Dim blockToSend(4) As Byte
         blockToSend(0) = &HE0
-        blockToSend(1) = Me.ChipAddress And &H7F
+        blockToSend(1) = chipAddress And &H7F
         blockToSend(2) = lutAddress And &H7F
 
         If pvt_readClockFrequencyMHz <> pvt_clockFrequencyMHz Then
@@ -577,7 +577,7 @@ Partial Public Class F5701
 
         Dim blockToSend(4) As Byte
         blockToSend(0) = &HE1
-        blockToSend(1) = Me.ChipAddress And &H7F
+        blockToSend(1) = chipAddress And &H7F
         blockToSend(2) = lutAddress And &H7F
 
         If pvt_readClockFrequencyMHz <> pvt_clockFrequencyMHz Then
@@ -605,7 +605,7 @@ Partial Public Class F5701
 
         Dim blockToSend(4) As Byte
         blockToSend(0) = &HE1
-        blockToSend(1) = Me.ChipAddress And &H7F
+        blockToSend(1) = chipAddress And &H7F
         blockToSend(2) = lutAddress And &H7F
 
         If pvt_readClockFrequencyMHz <> pvt_clockFrequencyMHz Then
