@@ -527,8 +527,7 @@ Partial Public Class F5701
     ''' <summary>
     ''' Probes chip addresses 0 to 7 with a write and read-back test on RSV_TXLO_SPARE. The result
     ''' holds every address that answered correctly. It is empty when none did or the port is
-    ''' closed. IoInterface must not be Nothing; that check sits outside the Try. ChipAddress and
-    ''' READBACK_EVERY_WRITE are restored before returning.
+    ''' missing or closed. ChipAddress and READBACK_EVERY_WRITE are restored before returning.
     ''' </summary>
     Public Function AutoDetectChipAddress() As List(Of Byte)
         Dim result As New List(Of Byte)
@@ -537,7 +536,7 @@ Partial Public Class F5701
         ' The probe does its own read-back compare below, so per-write readback is turned off for
         ' the duration.
         Me.READBACK_EVERY_WRITE = False
-        If Me.IoInterface.IsOpen Then
+        If Not IsNothing(Me.IoInterface) AndAlso Me.IoInterface.IsOpen Then
             For chipAddress As Byte = 0 To 7
                 Me.ChipAddress = chipAddress
                 Try
@@ -581,7 +580,7 @@ Partial Public Class F5701
     Public Function AutoDetectDevice() As F5701.F5701_DEVICE
         Dim originalCachedReadbackEveryWrite As Boolean = Me.READBACK_EVERY_WRITE
         Me.READBACK_EVERY_WRITE = False
-        If Me.IoInterface.IsOpen Then
+        If Not IsNothing(Me.IoInterface) AndAlso Me.IoInterface.IsOpen Then
             Try
                 Dim valueArray = {&H1US, &H2US, &H4US, &H8US, &H10US, &H20US, &H40US, &H0US}
                 For Each value In valueArray
