@@ -120,6 +120,19 @@ Public Class DeviceTests
     End Sub
 
     <Fact>
+    Public Sub AnExplicitChipAddressReadsAndWritesThatChipAlone()
+        dut.WriteRegister(dut.REG_SPARE_ADDR, &H5A5AUS, , 5)
+        dut.WriteRegister(dut.REG_SPARE_ADDR, 0US, , 0)
+        Assert.Equal(&H5A5AUS, dut.ReadRegister(dut.REG_SPARE_ADDR, CByte(5)))
+        dut.READBACK_EVERY_WRITE = True
+        dut.WriteLutRxVGA(3, 2, 2, 0, 0, 0)
+        dut.WriteLutRxVGA(3, 19, 22, 1, 0, 5)
+        dut.WriteLutLocal(4, F5701_DLL.F5701.LUT_TYPE.VGA, {19US << 7}, 5)
+        Assert.Equal(New Byte() {19, 2, 19}, {dut.ReadLocalLut_RxVgaStruct(3, 5).Vga2CtrlValue, dut.ReadLocalLut_RxVgaStruct(3, 0).Vga2CtrlValue,
+                                            dut.ReadLocalLut_RxVgaStruct(4, 5).Vga2CtrlValue})
+    End Sub
+
+    <Fact>
     Public Sub AutoDetectFindsTheSimulatedChipsAndTheirVariant()
         Dim setting = Environment.GetEnvironmentVariable("F5701_SIM_CHIPS")
         If String.IsNullOrWhiteSpace(setting) Then setting = "0"

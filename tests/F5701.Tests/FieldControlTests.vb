@@ -14,7 +14,9 @@ Public Class FieldControlTests
             form.cbAdcAvg2.SelectedIndex = 3
             form.chkLblCtrlCfgTrn2.Checked = Not form.chkLblCtrlCfgTrn2.Checked
             form.cbCtrlCfgStrobeProg.SelectedIndex = 1
+            form.nudAdcClkHigh.Value = 12
             Assert.Equal(9, CInt(chip.TX_PA_BIAS))
+            Assert.Equal(12, CInt(chip.ADC_CLK_HIGH))
             Assert.Equal({3, 3, 3}, {form.cbAdcAvg.SelectedIndex, form.cbAdcAvg3.SelectedIndex, CInt(chip.ADC_AVG)})
             Assert.Equal(form.chkLblCtrlCfgTrn2.Checked, form.chkLblCtrlCfgTrn.Checked)
             Assert.Equal(If(form.chkLblCtrlCfgTrn.Checked, 1, 0), CInt(chip.TRN))
@@ -208,6 +210,8 @@ Public Class FieldControlTests
             Dim chip = DeviceTests.OpenBoard()
             Dim form = driver.Form
             driver.Click(form.btnSetDefaults)
+            ' A conversion started by hand earlier leaves ADC start on; the measure still starts its own.
+            form.chkAdcCtrlAdcStart.Checked = True
             chip.WriteRegister(79 + 9, 0US)
             chip.WriteRegister(79 + 1, 0US)
             driver.Click(form.btnAdcMeasTemp)
