@@ -88,7 +88,6 @@ Public Class LogWindow
             ' address of 26 with index 5 gives 0x1A and 0x0005.
             Dim logTxt As String = String.Format("{0, -20} {1,5}    0x{2, 2:X2} {3, 20}     0x{4, 4:X4} {5}", GetDateTimeStamp, readWrite.ToString, chipAddress, "LOCAL FAST BEAM", index, vbCrLf)
             txtBoxObj.AppendText(logTxt)
-            Dim nLines As Integer = txtBoxObj.Lines.Length
         End If
     End Sub
 
@@ -96,14 +95,12 @@ Public Class LogWindow
         If chkEnable.Checked = True Then
             Dim logTxt As String = String.Format("{0, -20} {1,5}    0x{2, 2:X2} {3, 20}     0x{4, 4:X4} {5}", GetDateTimeStamp, readWrite.ToString, chipAddress, "LOCAL FAST BEAM", index, vbCrLf)
             txtBoxObj.AppendText(logTxt)
-            Dim nLines As Integer = txtBoxObj.Lines.Length
         End If
     End Sub
     Sub SetFastBeamGlobalLogEntry(ByRef readWrite As ReadWriteEnum, ByRef index As Byte)
         If chkEnable.Checked = True Then
             Dim logTxt As String = String.Format("{0, -20} {1,5}     N/A {2, 20}     0x{3, 4:X4} {4}", GetDateTimeStamp, readWrite.ToString, "GLOBAL FAST BEAM", index, vbCrLf)
             txtBoxObj.AppendText(logTxt)
-            Dim nLines As Integer = txtBoxObj.Lines.Length
         End If
     End Sub
 
@@ -111,7 +108,6 @@ Public Class LogWindow
         If chkEnable.Checked = True Then
             Dim logTxt As String = String.Format("{0, -20} {1,5}    0x{2, 2:X2} {3, 5}     0x{4, 4:X4} 0x{5, 4:X4} {6}", GetDateTimeStamp, readWrite.ToString, chipAddress, "FBS", index, channel, vbCrLf)
             txtBoxObj.AppendText(logTxt)
-            Dim nLines As Integer = txtBoxObj.Lines.Length
         End If
     End Sub
 
@@ -119,18 +115,14 @@ Public Class LogWindow
         If chkEnable.Checked = True Then
             Dim logTxt As String = String.Format("{0, -20} {1,5}    0x{2, 2:X2} {3, 5}     0x{4, 4:X4} {5}", GetDateTimeStamp, readWrite.ToString, chipAddress, "FBS", index, vbCrLf)
             txtBoxObj.AppendText(logTxt)
-            Dim nLines As Integer = txtBoxObj.Lines.Length
         End If
     End Sub
 
 
     Sub AddFastBeamLocalLogEntry(ByRef readWrite As ReadWriteEnum, ByRef chipAddress As Integer, ByRef index As UInteger, ByRef channel As Byte)
         If chkEnable.Checked = True Then
-            Dim pTime As String = GetDateTimeStamp()
-            Dim deltaTime As TimeSpan = currentDateTime - lastDateTime
             Dim logTxt As String = String.Format("{0, -20} {1,5}    0x{2, 2:X2} {3, 5}     0x{4, 4:X4} 0x{5, 4:X4} {6}", GetDateTimeStamp, readWrite.ToString, chipAddress, "FBS", index, channel, vbCrLf)
             txtBoxObj.AppendText(logTxt)
-            Dim nLines As Integer = txtBoxObj.Lines.Length
         End If
     End Sub
 
@@ -138,7 +130,6 @@ Public Class LogWindow
         If chkEnable.Checked = True Then
             Dim logTxt As String = String.Format("{0, -20} {1,5}    0x{2, 2:X2} {3, 5}     0x{4, 4:X4} 0x{5, 2:X2} 0x{6, 4:X4} {7}", GetDateTimeStamp, readWrite.ToString, chipAddress, "FBS", index, hv, channel, vbCrLf)
             txtBoxObj.AppendText(logTxt)
-            Dim nLines As Integer = txtBoxObj.Lines.Length
         End If
     End Sub
 
@@ -149,7 +140,6 @@ Public Class LogWindow
             ' False as 0x0000.
             Dim logTxt As String = String.Format("{0, -20} {1,5}    0x{2, 2:X2}                0x{3, 2:X2}     0x{4, 4:X4} {5}", GetDateTimeStamp, readWrite.ToString, chipAddress, regAddr, CInt(logValue), vbCrLf)
             txtBoxObj.AppendText(logTxt)
-            Dim nLines As Integer = txtBoxObj.Lines.Length
         End If
     End Sub
 
@@ -157,7 +147,6 @@ Public Class LogWindow
         If chkEnable.Checked = True Then
             Dim logTxt As String = String.Format("{0, -20} {1,5}    0x{2, 2:X2}                0x{3, 2:X2}     0x{4, 4:X4} {5}", GetDateTimeStamp, readWrite.ToString, chipAddress, regAddr, logValue, vbCrLf)
             txtBoxObj.AppendText(logTxt)
-            Dim nLines As Integer = txtBoxObj.Lines.Length
         End If
     End Sub
 
@@ -165,7 +154,6 @@ Public Class LogWindow
         If chkEnable.Checked = True Then
             Dim logTxt As String = String.Format("{0, -20} {1,5}                         0x{2, 2:X2}     0x{3, 4:X4} {4}", GetDateTimeStamp, readWrite.ToString, regAddr, logValue, vbCrLf)
             txtBoxObj.AppendText(logTxt)
-            Dim nLines As Integer = txtBoxObj.Lines.Length
         End If
     End Sub
 
@@ -173,7 +161,6 @@ Public Class LogWindow
         If chkEnable.Checked = True Then
             Dim logTxt As String = String.Format("{0, -20} {1,5}    {2, 20}     0x{3, 4:X4} {4}", GetDateTimeStamp, readWrite.ToString, logFieldName, logValue, vbCrLf)
             txtBoxObj.AppendText(logTxt)
-            Dim nLines As Integer = txtBoxObj.Lines.Length
         End If
     End Sub
 
@@ -182,7 +169,6 @@ Public Class LogWindow
         If chkEnable.Checked = True Then
             Dim logTxt As String = String.Format("{0, -20} {1,5}    {2, 20}     0x{3, 2:X2} {4}", GetDateTimeStamp, readWrite.ToString, logFieldName, logValue, vbCrLf)
             txtBoxObj.AppendText(logTxt)
-            Dim nLines As Integer = txtBoxObj.Lines.Length
         End If
     End Sub
 
@@ -192,7 +178,6 @@ Public Class LogWindow
             ' as 0x11170 and widens the line.
             Dim logTxt As String = String.Format("{0, -20} {1,5}    {2, 20}     0x{3, 4:X4} {4}", GetDateTimeStamp, readWrite.ToString, logFieldName, logValue, vbCrLf)
             txtBoxObj.AppendText(logTxt)
-            Dim nLines As Integer = txtBoxObj.Lines.Length
         End If
     End Sub
 
@@ -202,7 +187,6 @@ Public Class LogWindow
             ' appears as "  -12".
             Dim logTxt As String = String.Format("{0, -20} {1,5}    {2, 20}     {3, 5:G} {4}", GetDateTimeStamp, readWrite.ToString, logFieldName, logValue, vbCrLf)
             txtBoxObj.AppendText(logTxt)
-            Dim nLines As Integer = txtBoxObj.Lines.Length
         End If
     End Sub
 
@@ -210,7 +194,6 @@ Public Class LogWindow
         If chkEnable.Checked = True Then
             Dim logTxt As String = String.Format("{0, -20} {1,5}    {2, 20}     0x{3, 4:X4} {4}", GetDateTimeStamp, readWrite.ToString, logFieldName, logValue, vbCrLf)
             txtBoxObj.AppendText(logTxt)
-            Dim nLines As Integer = txtBoxObj.Lines.Length
         End If
     End Sub
 
@@ -220,7 +203,6 @@ Public Class LogWindow
             ' As with the other Boolean overload, True prints as 0xFFFFFFFF and False as 0x0000.
             Dim logTxt As String = String.Format("{0, -20} {1,5}    0x{2, 2:X2} {3, 20}     0x{4, 4:X4} {5}", GetDateTimeStamp, readWrite.ToString, chipAddress, logFieldName, CInt(logValue), vbCrLf)
             txtBoxObj.AppendText(logTxt)
-            Dim nLines As Integer = txtBoxObj.Lines.Length
         End If
     End Sub
 
@@ -228,14 +210,12 @@ Public Class LogWindow
         If chkEnable.Checked = True Then
             Dim logTxt As String = String.Format("{0, -20} {1,5}    0x{2, 2:X2} {3, 20}     0x{4, 4:X4} {5}", GetDateTimeStamp, readWrite.ToString, chipAddress, logFieldName, logValue, vbCrLf)
             txtBoxObj.AppendText(logTxt)
-            Dim nLines As Integer = txtBoxObj.Lines.Length
         End If
     End Sub
     Sub AddAddressedLogEntry(ByRef readWrite As ReadWriteEnum, ByRef chipAddress As Integer, ByRef logFieldName As String, ByRef logValue As Integer)
         If chkEnable.Checked = True Then
             Dim logTxt As String = String.Format("{0, -20} {1,5}    0x{2, 2:X2} {3, 20}     0x{4, 4:X4} {5}", GetDateTimeStamp, readWrite.ToString, chipAddress, logFieldName, logValue, vbCrLf)
             txtBoxObj.AppendText(logTxt)
-            Dim nLines As Integer = txtBoxObj.Lines.Length
         End If
     End Sub
 
@@ -243,7 +223,6 @@ Public Class LogWindow
         If chkEnable.Checked = True Then
             Dim logTxt As String = String.Format("{0, -20} {1,5}    0x{2, 2:X2} {3, 20}     0x{4, 4:X4} {5}", GetDateTimeStamp, readWrite.ToString, chipAddress, logFieldName, logValue, vbCrLf)
             txtBoxObj.AppendText(logTxt)
-            Dim nLines As Integer = txtBoxObj.Lines.Length
         End If
     End Sub
 
@@ -252,7 +231,6 @@ Public Class LogWindow
         If chkEnable.Checked = True Then
             Dim logTxt As String = String.Format("{0, -20} {1,5}    0x{2, 2:X2} {3, 20} {4}", GetDateTimeStamp, readWrite.ToString, chipAddress, logFieldName, vbCrLf)
             txtBoxObj.AppendText(logTxt)
-            Dim nLines As Integer = txtBoxObj.Lines.Length
         End If
     End Sub
 
@@ -260,7 +238,6 @@ Public Class LogWindow
         If chkEnable.Checked = True Then
             Dim logTxt As String = String.Format("{0, -20} {1,5}    0x{2, 2:X2} {3, 20}       {4, 4} {5}", GetDateTimeStamp, readWrite.ToString, chipAddress, logFieldName, logValue, vbCrLf)
             txtBoxObj.AppendText(logTxt)
-            Dim nLines As Integer = txtBoxObj.Lines.Length
         End If
     End Sub
 
@@ -268,7 +245,6 @@ Public Class LogWindow
         If chkEnable.Checked = True Then
             Dim logTxt As String = String.Format("{0, -20} {1,5}    0x{2, 2:X2} {3, 20}       {4, 4} {5}", GetDateTimeStamp, readWrite.ToString, chipAddress, logFieldName, logValue, vbCrLf)
             txtBoxObj.AppendText(logTxt)
-            Dim nLines As Integer = txtBoxObj.Lines.Length
         End If
     End Sub
 
@@ -276,7 +252,6 @@ Public Class LogWindow
         If chkEnable.Checked = True Then
             Dim logTxt As String = String.Format("{0, -20} {1,5}    0x{2, 2:X2} {3, 20}       {4, 4} {5}", GetDateTimeStamp, readWrite.ToString, chipAddress, logFieldName, logValue, vbCrLf)
             txtBoxObj.AppendText(logTxt)
-            Dim nLines As Integer = txtBoxObj.Lines.Length
         End If
     End Sub
 
@@ -286,14 +261,12 @@ Public Class LogWindow
             ' roughly line up with the other entries.
             Dim logTxt As String = String.Format("{0, -20}          0x{1, 2:X2} {2} {3}", GetDateTimeStamp, chipAddress, logMessageName, vbCrLf)
             txtBoxObj.AppendText(logTxt)
-            Dim nLines As Integer = txtBoxObj.Lines.Length
         End If
     End Sub
     Sub AddAddressedLogEntry(ByRef logMessageName As String)
         If chkEnable.Checked = True Then
             Dim logTxt As String = String.Format("{0, -20}              {1} {2}", GetDateTimeStamp, logMessageName, vbCrLf)
             txtBoxObj.AppendText(logTxt)
-            Dim nLines As Integer = txtBoxObj.Lines.Length
         End If
     End Sub
 
@@ -321,7 +294,6 @@ Public Class LogWindow
         If chkEnable.Checked = True Then
             Dim logTxt As String = String.Format("{0, -20} {1,5}        {2, 20}         0x{3, 2:X2} {4}", GetDateTimeStamp, readWrite.ToString, logFieldName, logValue, vbCrLf)
             txtBoxObj.AppendText(logTxt)
-            Dim nLines As Integer = txtBoxObj.Lines.Length
         End If
     End Sub
 
@@ -336,7 +308,6 @@ Public Class LogWindow
         If chkEnable.Checked = True Then
             Dim logTxt As String = String.Format("{0, -20} {1,5}        {2, 20} {3}", GetDateTimeStamp, readWrite.ToString, logFieldName, vbCrLf)
             txtBoxObj.AppendText(logTxt)
-            Dim nLines As Integer = txtBoxObj.Lines.Length
         End If
     End Sub
 
