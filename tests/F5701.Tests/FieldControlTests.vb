@@ -120,16 +120,16 @@ Public Class FieldControlTests
     Public Sub ResetButtonWritesTheResetFieldOnlyWhenConfirmed()
         Using driver As New FormDriver()
             Dim chip = DeviceTests.OpenBoard()
-            chip.WriteRegister(0, 0US)
+            chip.WriteRegister(chip.REG_CTRL_CFG_ADDR, 0US)
             driver.Answers.Enqueue(DialogResult.No)
             driver.Click(driver.Form.btnCtrlCfgReset)
-            Assert.Equal(0, CInt(chip.ReadRegister(0, 0, False)))
+            Assert.Equal(0, CInt(chip.ReadRegister(chip.REG_CTRL_CFG_ADDR, CByte(0), False)))
             Assert.Single(driver.Messages)
             chip.TX_PA_BIAS = 10
             driver.Answers.Enqueue(DialogResult.Yes)
             driver.Answers.Enqueue(DialogResult.No)
             driver.Click(driver.Form.btnCtrlCfgReset)
-            Assert.Equal(&H2000, chip.ReadRegister(0, 0, False) And &H2000)
+            Assert.Equal(&H2000, chip.ReadRegister(chip.REG_CTRL_CFG_ADDR, CByte(0), False) And &H2000)
             Assert.Equal(10D, driver.Form.nudTxPaBias.Value)
             Assert.Contains("Reset complete.", driver.Messages.Last)
         End Using
@@ -212,8 +212,8 @@ Public Class FieldControlTests
             driver.Click(form.btnSetDefaults)
             ' A conversion started by hand earlier leaves ADC start on; the measure still starts its own.
             form.chkAdcCtrlAdcStart.Checked = True
-            chip.WriteRegister(79 + 9, 0US)
-            chip.WriteRegister(79 + 1, 0US)
+            chip.WriteRegister(chip.REG_DATA_ADC_CHN_9_ADDR, 0US)
+            chip.WriteRegister(chip.REG_DATA_ADC_CHN_1_ADDR, 0US)
             driver.Click(form.btnAdcMeasTemp)
             driver.Click(form.btnAdcMeasPowerDet)
             Dim temperatureAdc = chip.VALUE_9, detectorAdc = chip.VALUE_1
