@@ -430,26 +430,16 @@ Public Class calneTia
             ' The snapped value is written back to the trackbar, so it also goes through the
             ' trackbar's range handling.
             gTrkBar1.Value = trkBarValue
-            If gTrkBar1.ValueDivisor = gTrackBar.eValueDivisor.e1 Then
-                textBox1.Text = ((gTrkBar1.Value * SCALE_FACTOR) + OFFSET_VALUE).ToString(_textBoxStringFormat)
-            ElseIf gTrkBar1.ValueDivisor = gTrackBar.eValueDivisor.e10 Then
-                textBox1.Text = (((gTrkBar1.Value * SCALE_FACTOR) / 10.0) + OFFSET_VALUE).ToString(_textBoxStringFormat)
-            ElseIf gTrkBar1.ValueDivisor = gTrackBar.eValueDivisor.e100 Then
-                textBox1.Text = (((gTrkBar1.Value * SCALE_FACTOR) / 100.0) + OFFSET_VALUE).ToString(_textBoxStringFormat)
-            ElseIf gTrkBar1.ValueDivisor = gTrackBar.eValueDivisor.e1000 Then
-                textBox1.Text = (((gTrkBar1.Value * SCALE_FACTOR) / 1000.0) + OFFSET_VALUE).ToString(_textBoxStringFormat)
-            End If
-        Else
-            'Else preserve the format string
-            If gTrkBar1.ValueDivisor = gTrackBar.eValueDivisor.e1 Then
-                textBox1.Text = ((gTrkBar1.Value * SCALE_FACTOR) + OFFSET_VALUE).ToString(_textBoxStringFormat)
-            ElseIf gTrkBar1.ValueDivisor = gTrackBar.eValueDivisor.e10 Then
-                textBox1.Text = (((gTrkBar1.Value * SCALE_FACTOR) / 10.0) + OFFSET_VALUE).ToString(_textBoxStringFormat)
-            ElseIf gTrkBar1.ValueDivisor = gTrackBar.eValueDivisor.e100 Then
-                textBox1.Text = (((gTrkBar1.Value * SCALE_FACTOR) / 100.0) + OFFSET_VALUE).ToString(_textBoxStringFormat)
-            ElseIf gTrkBar1.ValueDivisor = gTrackBar.eValueDivisor.e1000 Then
-                textBox1.Text = (((gTrkBar1.Value * SCALE_FACTOR) / 1000.0) + OFFSET_VALUE).ToString(_textBoxStringFormat)
-            End If
+        End If
+        ' Either way the text is rewritten from the trackbar value, which preserves the format string.
+        If gTrkBar1.ValueDivisor = gTrackBar.eValueDivisor.e1 Then
+            textBox1.Text = ((gTrkBar1.Value * SCALE_FACTOR) + OFFSET_VALUE).ToString(_textBoxStringFormat)
+        ElseIf gTrkBar1.ValueDivisor = gTrackBar.eValueDivisor.e10 Then
+            textBox1.Text = (((gTrkBar1.Value * SCALE_FACTOR) / 10.0) + OFFSET_VALUE).ToString(_textBoxStringFormat)
+        ElseIf gTrkBar1.ValueDivisor = gTrackBar.eValueDivisor.e100 Then
+            textBox1.Text = (((gTrkBar1.Value * SCALE_FACTOR) / 100.0) + OFFSET_VALUE).ToString(_textBoxStringFormat)
+        ElseIf gTrkBar1.ValueDivisor = gTrackBar.eValueDivisor.e1000 Then
+            textBox1.Text = (((gTrkBar1.Value * SCALE_FACTOR) / 1000.0) + OFFSET_VALUE).ToString(_textBoxStringFormat)
         End If
 
         ' This is updated after every change, including a snapped one, so the next move is
