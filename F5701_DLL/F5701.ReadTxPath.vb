@@ -326,7 +326,7 @@ Partial Public Class F5701
                 lastRegisterWritten = values(i)
                 lastRegisterAddressWritten = CType(registerAddress + i, Byte)
                 lastRegisterReadValue = regValuesRead(i)
-                If lastRegisterWritten = lastRegisterReadValue Then Exit For
+                If lastRegisterWritten = lastRegisterReadValue Then Continue For
 
                 ' Code Block 2
                 Dim x As UShort = Me.ReadRegister(lastRegisterAddressWritten, 1, chipAddr, False)(0)
@@ -334,10 +334,11 @@ Partial Public Class F5701
                 ' Code Block 3
                 If values(i) <> x Then
                     readbackError = True
+                    Exit For
                 Else
                     readbackError = False
                     RaiseEvent RegisterReadError(Me, CType(registerAddress + i, Byte))
-                    Exit For
+                    Continue For
                 End If
             Next
             If Not readbackError Then Exit For

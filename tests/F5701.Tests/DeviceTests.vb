@@ -76,6 +76,11 @@ Public Class DeviceTests
             dut.RESET = 1
             Assert.Equal(&H2500US, dut.ReadRegister(dut.REG_CTRL_CFG_ADDR) And &H2700US)
             Assert.Equal(5US, second.SA_IDX)
+            ' No chip answers at address 1, so both registers read back &HFFFF: the first matches, the second fails.
+            Dim failed As UInteger = 0
+            AddHandler dut.RegisterWriteError, Sub(sender, address) failed = address
+            Assert.ThrowsAny(Of Exception)(Sub() dut.WriteRegister(dut.REG_SPARE_ADDR, {&HFFFFUS, 0US}, , 1))
+            Assert.Equal(dut.REG_SPARE_ADDR + 1UI, failed)
         Finally
             second.Close()
         End Try
